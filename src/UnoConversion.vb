@@ -1,0 +1,98 @@
+Partial Module UnoConversion
+    ' PropertyValue array that holds values like Overwrite, FilterName for calling loadComponentFromURL
+    Private propertyValue(1) As unoidl.com.sun.star.beans.PropertyValue
+    Private componentLoader As unoidl.com.sun.star.frame.XComponentLoader
+    Private connected As Boolean = False
+    Private setPropertyValue As Boolean = False
+
+
+    Private TextFamily() As String = {".txt", ".rtf", ".doc", ".odt", ".html", ".pdf", ".docx", ".sxw"}
+    Private SpreadSheetFamily() As String = {".xls", ".pdf", ".html", ".ods", ".sxc", ".xlsx", ".csv", ".tsv"}
+    Private PresentationFamily() As String = {".swf", ".pdf", ".html", ".odp", ".sxi", ".ppt", ".pptx"}
+    Private DrawingFamily() As String = {".swf", ".pdf", ".odg", ".svg"}
+
+
+    ''' <summary>
+    ''' Returns the string "True" on success, and otherwise "False" or the exception text, so
+    ''' callers must compare against "True".
+    ''' </summary>
+    Friend Function OOOConvert(ByVal filenameInput As String, ByVal filenameoutput As String)
+        Dim result As String = OOoConnect()
+        Try
+            ' OOoConnect also reports through strings, so only the exact text "True" means the
+            ' loader is ready.
+            If result = "True" Then
+                OOoSetFileProperty()
+                ' Load the document and store it to disk
+                Dim xComponent As unoidl.com.sun.star.lang.XComponent = componentLoader.loadComponentFromURL(PathConverter(filenameInput), "_blank", 0, propertyValue)
+                Dim props(0) As unoidl.com.sun.star.beans.PropertyValue
+                ' The save filter depends on both extensions, for example ".docx" in and ".pdf"
+                ' out.
+                props = SetSavePropsValue(IO.Path.GetExtension(filenameInput), IO.Path.GetExtension(filenameoutput))
+                ' storeToURL writes a copy; the loaded document stays open until dispose below.
+                CType(xComponent, unoidl.com.sun.star.frame.XStorable).storeToURL(PathConverter(filenameoutput), props)
+                ' Close the xComponent
+                xComponent.dispose()
+            Else
+                Return result
+            End If
+        Catch ex As Exception
+            dlgMsgBox.DlgMsgBox_show("oooconvert err:" & ex.ToString(), My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return ex.ToString()
+        End Try
+        Return "True"
+    End Function
+    Private Function InitOpenOfficeEnvironment()
+        ' The machine-wide UNO_PATH must equal sofficedirectoryPath. OK ends the application,
+        ' while Cancel returns False and skips the conversion.
+        If Not GetUserEnvironmentVarRegKey() = sofficedirectoryPath Then
+            dlgMsgBox.DlgMsgBox_show(My.Resources.ApplicationnotinstalledproperlyTryreinstalling, My.Resources.strError, MessageBoxButtons.OKCancel, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            If dlgMsgBox.DialogResult = Windows.Forms.DialogResult.OK Then
+                Call endApplication()
+            Else
+                Return False
+            End If
+        End If
+        Return True
+
+    End Function
+    Private Function PathConverter(ByVal file As String) As String
+        Try
+            file = file.Replace("\", "/")
+            Return "file:///" & file
+        Catch ex As Exception
+            dlgMsgBox.DlgMsgBox_show(ex.ToString(), My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return ""
+        End Try
+    End Function
+
+    Function OOoConnect()
+        Try
+            If InitOpenOfficeEnvironment() Then
+                Dim ctx As unoidl.com.sun.star.uno.XComponentContext = Nothing
+                Try
+                    ' A bootstrap failure arrives as SEHException; its text is returned without
+                    ' showing a dialog.
+                    ctx = uno.util.Bootstrap.bootstrap()
+                Catch ex As System.Runtime.InteropServices.SEHException
+                    Return ex.ToString()
+                End Try
+
+                Dim mgr As unoidl.com.sun.star.lang.XMultiServiceFactory = ctx.getServiceManager()
+
+                componentLoader = mgr.createInstance("com.sun.star.frame.Desktop")
+            Else
+                Return "False"
+            End If
+            Return "True"
+        Catch ex As Exception
+            dlgMsgBox.DlgMsgBox_show(ex.ToString())
+            Return ex.ToString()
+        End Try
+    End Function
+    Public Function GetUserEnvironmentVarRegKey()
+        Dim ssss As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Environment", "UNO_PATH", Nothing)
+        Return ssss
+    End Function
+
+End Module
