@@ -26,39 +26,39 @@ Partial Class AVSettings
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AVSettings))
         Me.listboxSubOptions = New System.Windows.Forms.ListBox
         Me.flowpanelAVConversion = New System.Windows.Forms.FlowLayoutPanel
-        Me.btnAvi = New BullsHitConverter.GlassButton
-        Me.btnMp3 = New BullsHitConverter.GlassButton
-        Me.btnMpg = New BullsHitConverter.GlassButton
-        Me.btnFlv = New BullsHitConverter.GlassButton
-        Me.btnWma = New BullsHitConverter.GlassButton
-        Me.btnWmv = New BullsHitConverter.GlassButton
-        Me.btnMp4 = New BullsHitConverter.GlassButton
-        Me.btn3gp = New BullsHitConverter.GlassButton
-        Me.btnOgg = New BullsHitConverter.GlassButton
-        Me.btnQuickTime = New BullsHitConverter.GlassButton
-        Me.btnDv = New BullsHitConverter.GlassButton
-        Me.btnAndroid = New BullsHitConverter.GlassButton
-        Me.btnDvd = New BullsHitConverter.GlassButton
-        Me.btnBlackberry = New BullsHitConverter.GlassButton
-        Me.btnipod = New BullsHitConverter.GlassButton
-        Me.btnVcd = New BullsHitConverter.GlassButton
-        Me.btnLg = New BullsHitConverter.GlassButton
-        Me.btnPalm = New BullsHitConverter.GlassButton
-        Me.btnPsp = New BullsHitConverter.GlassButton
-        Me.btnPs3 = New BullsHitConverter.GlassButton
-        Me.btnZen = New BullsHitConverter.GlassButton
-        Me.btnRockbox = New BullsHitConverter.GlassButton
-        Me.btnBravia = New BullsHitConverter.GlassButton
-        Me.btnMobile = New BullsHitConverter.GlassButton
-        Me.btnNokia = New BullsHitConverter.GlassButton
-        Me.btnAac = New BullsHitConverter.GlassButton
-        Me.btnMp2 = New BullsHitConverter.GlassButton
-        Me.btnWav = New BullsHitConverter.GlassButton
-        Me.btnFlac = New BullsHitConverter.GlassButton
-        Me.btnVob = New BullsHitConverter.GlassButton
-        Me.btnRm = New BullsHitConverter.GlassButton
-        Me.btnMkv = New BullsHitConverter.GlassButton
-        Me.btnSwfAV = New BullsHitConverter.GlassButton
+        Me.btnAvi = New CodeVendor.Controls.GlassButton
+        Me.btnMp3 = New CodeVendor.Controls.GlassButton
+        Me.btnMpg = New CodeVendor.Controls.GlassButton
+        Me.btnFlv = New CodeVendor.Controls.GlassButton
+        Me.btnWma = New CodeVendor.Controls.GlassButton
+        Me.btnWmv = New CodeVendor.Controls.GlassButton
+        Me.btnMp4 = New CodeVendor.Controls.GlassButton
+        Me.btn3gp = New CodeVendor.Controls.GlassButton
+        Me.btnOgg = New CodeVendor.Controls.GlassButton
+        Me.btnQuickTime = New CodeVendor.Controls.GlassButton
+        Me.btnDv = New CodeVendor.Controls.GlassButton
+        Me.btnAndroid = New CodeVendor.Controls.GlassButton
+        Me.btnDvd = New CodeVendor.Controls.GlassButton
+        Me.btnBlackberry = New CodeVendor.Controls.GlassButton
+        Me.btnipod = New CodeVendor.Controls.GlassButton
+        Me.btnVcd = New CodeVendor.Controls.GlassButton
+        Me.btnLg = New CodeVendor.Controls.GlassButton
+        Me.btnPalm = New CodeVendor.Controls.GlassButton
+        Me.btnPsp = New CodeVendor.Controls.GlassButton
+        Me.btnPs3 = New CodeVendor.Controls.GlassButton
+        Me.btnZen = New CodeVendor.Controls.GlassButton
+        Me.btnRockbox = New CodeVendor.Controls.GlassButton
+        Me.btnBravia = New CodeVendor.Controls.GlassButton
+        Me.btnMobile = New CodeVendor.Controls.GlassButton
+        Me.btnNokia = New CodeVendor.Controls.GlassButton
+        Me.btnAac = New CodeVendor.Controls.GlassButton
+        Me.btnMp2 = New CodeVendor.Controls.GlassButton
+        Me.btnWav = New CodeVendor.Controls.GlassButton
+        Me.btnFlac = New CodeVendor.Controls.GlassButton
+        Me.btnVob = New CodeVendor.Controls.GlassButton
+        Me.btnRm = New CodeVendor.Controls.GlassButton
+        Me.btnMkv = New CodeVendor.Controls.GlassButton
+        Me.btnSwfAV = New CodeVendor.Controls.GlassButton
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.comboboxFrameSize = New System.Windows.Forms.ComboBox
         Me.numericupdownHeight = New System.Windows.Forms.NumericUpDown
@@ -84,13 +84,13 @@ Partial Class AVSettings
         Me.lblAudioBitrate = New System.Windows.Forms.Label
         Me.groupboxGeneralSettings = New CodeVendor.Controls.Grouper
         Me.lblSystemUsage = New System.Windows.Forms.Label
-        Me.btnAdvanced = New BullsHitConverter.GlassButton
-        Me.btnCancel = New BullsHitConverter.GlassButton
-        Me.btnOK = New BullsHitConverter.GlassButton
-        Me.btnResetSettings = New BullsHitConverter.GlassButton
-        Me.btnRestoreDefault = New BullsHitConverter.GlassButton
-        Me.btnApplyPresets = New BullsHitConverter.GlassButton
-        Me.btnSetasdefault = New BullsHitConverter.GlassButton
+        Me.btnAdvanced = New CodeVendor.Controls.GlassButton
+        Me.btnCancel = New CodeVendor.Controls.GlassButton
+        Me.btnOK = New CodeVendor.Controls.GlassButton
+        Me.btnResetSettings = New CodeVendor.Controls.GlassButton
+        Me.btnRestoreDefault = New CodeVendor.Controls.GlassButton
+        Me.btnApplyPresets = New CodeVendor.Controls.GlassButton
+        Me.btnSetasdefault = New CodeVendor.Controls.GlassButton
         Me.bgWorkerFindDuration = New System.ComponentModel.BackgroundWorker
         Me.flowpanelAVConversion.SuspendLayout()
         CType(Me.numericupdownHeight, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -964,44 +964,44 @@ Partial Class AVSettings
     End Sub
     Friend WithEvents listboxSubOptions As System.Windows.Forms.ListBox
     Friend WithEvents flowpanelAVConversion As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents btnOK As BullsHitConverter.GlassButton
-    Friend WithEvents btnCancel As BullsHitConverter.GlassButton
-    Friend WithEvents btnSetasdefault As BullsHitConverter.GlassButton
-    Friend WithEvents btnApplyPresets As BullsHitConverter.GlassButton
-    Friend WithEvents btnRestoreDefault As BullsHitConverter.GlassButton
-    Friend WithEvents btnResetSettings As BullsHitConverter.GlassButton
+    Friend WithEvents btnOK As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnCancel As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnSetasdefault As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnApplyPresets As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnRestoreDefault As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnResetSettings As CodeVendor.Controls.GlassButton
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents btnAvi As BullsHitConverter.GlassButton
-    Friend WithEvents btnMp3 As BullsHitConverter.GlassButton
-    Friend WithEvents btnMpg As BullsHitConverter.GlassButton
-    Friend WithEvents btnFlv As BullsHitConverter.GlassButton
-    Friend WithEvents btnWma As BullsHitConverter.GlassButton
-    Friend WithEvents btnWmv As BullsHitConverter.GlassButton
-    Friend WithEvents btnMp4 As BullsHitConverter.GlassButton
-    Friend WithEvents btn3gp As BullsHitConverter.GlassButton
-    Friend WithEvents btnOgg As BullsHitConverter.GlassButton
-    Friend WithEvents btnQuickTime As BullsHitConverter.GlassButton
-    Friend WithEvents btnDv As BullsHitConverter.GlassButton
-    Friend WithEvents btnAndroid As BullsHitConverter.GlassButton
-    Friend WithEvents btnDvd As BullsHitConverter.GlassButton
-    Friend WithEvents btnBlackberry As BullsHitConverter.GlassButton
-    Friend WithEvents btnipod As BullsHitConverter.GlassButton
-    Friend WithEvents btnVcd As BullsHitConverter.GlassButton
-    Friend WithEvents btnLg As BullsHitConverter.GlassButton
-    Friend WithEvents btnPalm As BullsHitConverter.GlassButton
-    Friend WithEvents btnPsp As BullsHitConverter.GlassButton
-    Friend WithEvents btnPs3 As BullsHitConverter.GlassButton
-    Friend WithEvents btnZen As BullsHitConverter.GlassButton
-    Friend WithEvents btnRockbox As BullsHitConverter.GlassButton
-    Friend WithEvents btnBravia As BullsHitConverter.GlassButton
-    Friend WithEvents btnMobile As BullsHitConverter.GlassButton
-    Friend WithEvents btnNokia As BullsHitConverter.GlassButton
-    Friend WithEvents btnAac As BullsHitConverter.GlassButton
-    Friend WithEvents btnMp2 As BullsHitConverter.GlassButton
-    Friend WithEvents btnWav As BullsHitConverter.GlassButton
-    Friend WithEvents btnFlac As BullsHitConverter.GlassButton
-    Friend WithEvents btnVob As BullsHitConverter.GlassButton
-    Friend WithEvents btnRm As BullsHitConverter.GlassButton
+    Friend WithEvents btnAvi As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnMp3 As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnMpg As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnFlv As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnWma As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnWmv As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnMp4 As CodeVendor.Controls.GlassButton
+    Friend WithEvents btn3gp As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnOgg As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnQuickTime As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnDv As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnAndroid As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnDvd As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnBlackberry As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnipod As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnVcd As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnLg As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnPalm As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnPsp As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnPs3 As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnZen As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnRockbox As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnBravia As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnMobile As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnNokia As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnAac As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnMp2 As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnWav As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnFlac As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnVob As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnRm As CodeVendor.Controls.GlassButton
     Private WithEvents groupboxVideoSettings As CodeVendor.Controls.Grouper
     Friend WithEvents lblHeight As System.Windows.Forms.Label
     Friend WithEvents lblWidth As System.Windows.Forms.Label
@@ -1026,8 +1026,8 @@ Partial Class AVSettings
     Friend WithEvents comboboxThreads As System.Windows.Forms.ComboBox
     Friend WithEvents lblSystemUsage As System.Windows.Forms.Label
     Private WithEvents groupboxGeneralSettings As CodeVendor.Controls.Grouper
-    Friend WithEvents btnAdvanced As BullsHitConverter.GlassButton
-    Friend WithEvents btnMkv As BullsHitConverter.GlassButton
-    Friend WithEvents btnSwfAV As BullsHitConverter.GlassButton
+    Friend WithEvents btnAdvanced As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnMkv As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnSwfAV As CodeVendor.Controls.GlassButton
     Friend WithEvents bgWorkerFindDuration As System.ComponentModel.BackgroundWorker
 End Class

@@ -40,8 +40,8 @@ Partial Class AVsettingsAdvanced
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
-        Me.btnCancel = New BullsHitConverter.GlassButton()
-        Me.btnOk = New BullsHitConverter.GlassButton()
+        Me.btnCancel = New CodeVendor.Controls.GlassButton()
+        Me.btnOk = New CodeVendor.Controls.GlassButton()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -192,8 +192,8 @@ Partial Class AVsettingsAdvanced
     Friend WithEvents lblStarttime As System.Windows.Forms.Label
     Friend WithEvents txtboxDuration As System.Windows.Forms.TextBox
     Friend WithEvents lblDuration As System.Windows.Forms.Label
-    Friend WithEvents btnCancel As BullsHitConverter.GlassButton
-    Friend WithEvents btnOk As BullsHitConverter.GlassButton
+    Friend WithEvents btnCancel As CodeVendor.Controls.GlassButton
+    Friend WithEvents btnOk As CodeVendor.Controls.GlassButton
     Friend WithEvents txtboxEndtime As System.Windows.Forms.TextBox
     Friend WithEvents radiobtnDuration As System.Windows.Forms.RadioButton
     Friend WithEvents radiobtnEndtime As System.Windows.Forms.RadioButton

@@ -38,7 +38,7 @@ Partial Class Feedback
         Me.lblDescription = New System.Windows.Forms.Label
         Me.radiobtnReportaProblem = New System.Windows.Forms.RadioButton
         Me.radiobtnGeneralFeedback = New System.Windows.Forms.RadioButton
-        Me.btnSend = New BullsHitConverter.GlassButton
+        Me.btnSend = New CodeVendor.Controls.GlassButton
         Me.GroupBoxFeedback.SuspendLayout()
         Me.SuspendLayout()
         '

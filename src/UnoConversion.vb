@@ -11,6 +11,12 @@ Partial Module UnoConversion
     Private PresentationFamily() As String = {".swf", ".pdf", ".html", ".odp", ".sxi", ".ppt", ".pptx"}
     Private DrawingFamily() As String = {".swf", ".pdf", ".odg", ".svg"}
 
+    ' The office's export filter for each extension of the family above, in the same order.
+    Private TextFilters() As String = {"Text", "Rich Text Format", "MS Word 97", "writer8", "HTML (StarWriter)", "writer_pdf_Export", "MS Word 2007 XML", "StarOffice XML (Writer)"}
+    Private SpreadSheetFilters() As String = {"MS Excel 97", "calc_pdf_Export", "HTML (StarCalc)", "calc8", "StarOffice XML (Calc)", "Calc MS Excel 2007 XML", "Text - txt - csv (StarCalc)", "Text - txt - csv (StarCalc)"}
+    Private PresentationFilters() As String = {"impress_flash_Export", "impress_pdf_Export", "impress_html_Export", "impress8", "StarOffice XML (Impress)", "MS PowerPoint 97", "Impress MS PowerPoint 2007 XML"}
+    Private DrawingFilters() As String = {"draw_flash_Export", "draw_pdf_Export", "draw8", "draw_svg_Export"}
+
 
     ''' <summary>
     ''' Returns the string "True" on success, and otherwise "False" or the exception text, so
@@ -93,6 +99,56 @@ Partial Module UnoConversion
     Public Function GetUserEnvironmentVarRegKey()
         Dim ssss As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Environment", "UNO_PATH", Nothing)
         Return ssss
+    End Function
+
+    ''' <summary>
+    ''' Fills the two load properties once: the document opens hidden and may be overwritten.
+    ''' </summary>
+    Private Sub OOoSetFileProperty()
+        If setPropertyValue Then Exit Sub
+        propertyValue(0) = New unoidl.com.sun.star.beans.PropertyValue
+        propertyValue(0).Name = "Hidden"
+        propertyValue(0).Value = New uno.Any(True)
+        propertyValue(1) = New unoidl.com.sun.star.beans.PropertyValue
+        propertyValue(1).Name = "Overwrite"
+        propertyValue(1).Value = New uno.Any(True)
+        setPropertyValue = True
+    End Sub
+
+    ''' <summary>
+    ''' The store properties for storeToURL: the export filter of the output extension within the
+    ''' input's family, and for .csv and .tsv the field separator.
+    ''' </summary>
+    Private Function SetSavePropsValue(ByVal inputExtension As String, ByVal outputExtension As String) As unoidl.com.sun.star.beans.PropertyValue()
+        inputExtension = inputExtension.ToLower
+        outputExtension = outputExtension.ToLower
+        Dim family() As String = TextFamily
+        Dim filters() As String = TextFilters
+        If Array.IndexOf(TextFamily, inputExtension) = -1 Then
+            If Array.IndexOf(SpreadSheetFamily, inputExtension) <> -1 Then
+                family = SpreadSheetFamily
+                filters = SpreadSheetFilters
+            ElseIf Array.IndexOf(PresentationFamily, inputExtension) <> -1 Then
+                family = PresentationFamily
+                filters = PresentationFilters
+            ElseIf Array.IndexOf(DrawingFamily, inputExtension) <> -1 Then
+                family = DrawingFamily
+                filters = DrawingFilters
+            End If
+        End If
+        Dim props As New List(Of unoidl.com.sun.star.beans.PropertyValue)
+        Dim index As Integer = Array.IndexOf(family, outputExtension)
+        If index <> -1 Then
+            props.Add(New unoidl.com.sun.star.beans.PropertyValue)
+            props(0).Name = "FilterName"
+            props(0).Value = New uno.Any(filters(index))
+        End If
+        If family Is SpreadSheetFamily AndAlso (outputExtension = ".csv" Or outputExtension = ".tsv") Then
+            props.Add(New unoidl.com.sun.star.beans.PropertyValue)
+            props(props.Count - 1).Name = "FilterOptions"
+            props(props.Count - 1).Value = New uno.Any(If(outputExtension = ".csv", "44", "9") & ",34,76")
+        End If
+        Return props.ToArray
     End Function
 
 End Module

@@ -48,7 +48,7 @@ Partial Class UserSettings
         Me.checkboxAskAVSettings = New System.Windows.Forms.CheckBox()
         Me.checkboxOpenbrowser = New System.Windows.Forms.CheckBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.btnApply = New BullsHitConverter.GlassButton()
+        Me.btnApply = New CodeVendor.Controls.GlassButton()
         Me.TabPageEXAudioVideo = New Dotnetrix.Controls.TabPageEX()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -61,7 +61,7 @@ Partial Class UserSettings
         Me.CheckBox3 = New System.Windows.Forms.CheckBox()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.CheckBox4 = New System.Windows.Forms.CheckBox()
-        Me.GlassButton1 = New BullsHitConverter.GlassButton()
+        Me.GlassButton1 = New CodeVendor.Controls.GlassButton()
         Me.groupboxAVpreference.SuspendLayout()
         Me.TabControlEXUserSettings.SuspendLayout()
         Me.TabPageEXGeneral.SuspendLayout()
@@ -639,7 +639,7 @@ Partial Class UserSettings
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents btnApply As BullsHitConverter.GlassButton
+    Friend WithEvents btnApply As CodeVendor.Controls.GlassButton
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents lblchangeinLanguageandskinswillbemadeonlyafterapplicationrestart As System.Windows.Forms.Label
     Friend WithEvents TabControlEXUserSettings As Dotnetrix.Controls.TabControlEX
@@ -655,7 +655,7 @@ Partial Class UserSettings
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
-    Friend WithEvents GlassButton1 As BullsHitConverter.GlassButton
+    Friend WithEvents GlassButton1 As CodeVendor.Controls.GlassButton
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox

@@ -339,12 +339,14 @@ Module StringExtensions
     ''' <param name="strText"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function NoWhiteSpace(ByVal strText As String) As String
         ' Only the space character is removed; tabs and line breaks remain.
         Return System.Text.RegularExpressions.Regex.Replace _
         (strText, " ", String.Empty, _
         System.Text.RegularExpressions.RegexOptions.IgnoreCase)
     End Function
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function SubStringBetween(ByVal stringIn As String, _
                                      ByVal fromChar As String, ByVal toChar As String) As String
 
@@ -400,7 +402,8 @@ Module StringExtensions
         End Try
 
     End Function
-    Public Function splitSeperatedByString(ByVal stringIn, ByVal seperator)
+    <System.Runtime.CompilerServices.Extension()> _
+    Public Function splitSeperatedByString(ByVal stringIn As String, ByVal seperator As String)
         ' return the substring from the stringin from 0 to seperator position and remaining string from the seperator position
         ' input "video_bitrate=245kb"
         ' seperator  = "="
