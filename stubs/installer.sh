@@ -1,0 +1,32 @@
+#!/usr/bin/env bash
+# Stand-in for the program's Windows installer, which is not in the source. It does the installer's
+# part on this machine: the helper programs beside the exe (links to Debian's ffmpeg, pdftohtml and
+# LibreOffice's program folder), the registry values Language and UNO_PATH (Mono keeps
+# HKEY_LOCAL_MACHINE as files), and the presets file in the user's documents folder.
+# Usage: installer.sh APP_FOLDER [LANGUAGE_CODE]   (LANGUAGE_CODE: en, ch, fr, de, jp, ru or es)
+set -e
+app="$(cd "$1" && pwd)/"
+language="${2:-en}"
+registry=/etc/mono/registry/LocalMachine
+
+mkdir -p "$app/Lib/FFmpeg" "$app/Lib/pdftohtml" "$app/Lib/Gooffice"
+ln -sfn "$(command -v ffmpeg)" "$app/Lib/FFmpeg/ffmpeg.exe"
+ln -sfn "$(command -v pdftohtml)" "$app/Lib/pdftohtml/pdftohtml.exe"
+ln -sfn /usr/lib/libreoffice/program "$app/Lib/Gooffice/program"
+
+# set_value KEY_PATH NAME VALUE: writes one string value, keeping the key's other values.
+set_value() {
+  local file="$registry/$1/values.xml"
+  mkdir -p "$(dirname "$file")"
+  [ -f "$file" ] || echo '<values>' > "$file"
+  perl -0pi -e "s{<value name=\"$2\"\\s+type=\"string\">[^<]*</value>\\s*}{}; s{</values>\\s*}{}" "$file"
+  printf '<value name="%s" type="string">%s</value>\n</values>\n' "$2" "$3" >> "$file"
+}
+set_value "software/ixteto/bullshit converter/v2.1" Language "$language"
+# The program checks that UNO_PATH equals its sofficedirectoryPath, App_Path() & "Lib\Gooffice\program".
+set_value "system/currentcontrolset/control/session manager/environment" UNO_PATH "${app}Lib\\Gooffice\\program"
+
+presets="$HOME/Ixteto/BullsHit Converter/V2.1"
+mkdir -p "$presets"
+[ -f "$presets/Presets.xml" ] || cp "$app/Presets.xml" "$presets/Presets.xml"
+[ -f "$presets/PresetsOriginal.xml" ] || cp "$app/Presets.xml" "$presets/PresetsOriginal.xml"
