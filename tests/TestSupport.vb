@@ -1,8 +1,8 @@
-''' <summary>
-''' Answers the program's modal message box while an action runs, and keeps what it said.
-''' </summary>
 Public Module TestSupport
 
+    ''' <summary>
+    ''' Answers the program's modal message box while an action runs, and keeps what it said.
+    ''' </summary>
     Public Function AnswerDialogs(ByVal answer As DialogResult, ByVal action As Action) As List(Of String)
         Dim said As New List(Of String)
         Using timer As New Timer With {.Interval = 100}
@@ -20,5 +20,17 @@ Public Module TestSupport
         End Using
         Return said
     End Function
+
+    ''' <summary>
+    ''' Does for the test binaries' folder what the installer does for the program's: runs the
+    ''' installer stand-in there and gives the office's folder to the UNO bridge.
+    ''' </summary>
+    Public Sub PretendInstalled()
+        Dim app As String = AppDomain.CurrentDomain.BaseDirectory
+        Using installer As Process = Process.Start("bash", String.Format("""{0}../../../../stubs/installer.sh"" ""{0}""", app))
+            installer.WaitForExit()
+        End Using
+        Environment.SetEnvironmentVariable("UNO_PATH", app & "Lib/Gooffice/program")
+    End Sub
 
 End Module
