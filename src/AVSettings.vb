@@ -474,8 +474,9 @@ Public Class AVSettings
     End Function
     Private Sub updateAvSettingOptions(ByVal presetValues)
         Dim presetValuesStruct As structAvconversionParameters = presetValues
-        comboboxAspectRatio.SelectedItem = presetValuesStruct.aspectratio
-        comboboxAudioBitrate.SelectedItem = presetValuesStruct.audiobitrate
+        ' A value that is not among the items leaves the selection as it is (Mono would clear it).
+        If comboboxAspectRatio.Items.Contains(presetValuesStruct.aspectratio) Then comboboxAspectRatio.SelectedItem = presetValuesStruct.aspectratio
+        If comboboxAudioBitrate.Items.Contains(presetValuesStruct.audiobitrate) Then comboboxAudioBitrate.SelectedItem = presetValuesStruct.audiobitrate
         If presetValuesStruct.audiochannels = "1" Then
             comboboxAudioChannels.SelectedItem = "Mono"
         Else
@@ -484,9 +485,9 @@ Public Class AVSettings
         ' The frame-size item is set first, which fires its handler. The width and height set
         ' afterwards overwrite what that handler put in the spinners.
         setSizeValues(presetValuesStruct)
-        comboboxSampleRate.SelectedItem = presetValuesStruct.samplerate
-        comboboxFrameRate.SelectedItem = presetValuesStruct.framerate
-        comboboxVideoBitrate.SelectedItem = presetValuesStruct.videobitrate
+        If comboboxSampleRate.Items.Contains(presetValuesStruct.samplerate) Then comboboxSampleRate.SelectedItem = presetValuesStruct.samplerate
+        If comboboxFrameRate.Items.Contains(presetValuesStruct.framerate) Then comboboxFrameRate.SelectedItem = presetValuesStruct.framerate
+        If comboboxVideoBitrate.Items.Contains(presetValuesStruct.videobitrate) Then comboboxVideoBitrate.SelectedItem = presetValuesStruct.videobitrate
 
     End Sub
     'structAVconversionParameterValue is object because unless it is object, return value in function setUserEnteredConversionParameterWithPreset cannot be returned to it (i.e.type mis-match).
@@ -706,6 +707,18 @@ Public Class AVSettings
             Case "swf"
                 My.Settings.swf = btnSubOptionNewValue
                 Return True
+            Case "wav"
+                My.Settings.wav = btnSubOptionNewValue
+                Return True
+            Case "mp2"
+                My.Settings.mp2 = btnSubOptionNewValue
+                Return True
+            Case "flac"
+                My.Settings.flac = btnSubOptionNewValue
+                Return True
+            Case "aac"
+                My.Settings.aac = btnSubOptionNewValue
+                Return True
 
 
         End Select
@@ -721,7 +734,7 @@ Public Class AVSettings
             numericupdownHeight.Value = 0
             numericupdownWidth.Value = 0
         Else
-            comboboxFrameSize.SelectedItem = presetValuesStruct.size
+            If comboboxFrameSize.Items.Contains(presetValuesStruct.size) Then comboboxFrameSize.SelectedItem = presetValuesStruct.size
             ' The spinners' Maximum are 1920 and 1080, so a preset size above that throws on
             ' assignment, as does a width or height that is not a number.
             numericupdownWidth.Value = Decimal.Parse(presetValuesStruct.width)

@@ -6,15 +6,15 @@ Public NotInheritable Class AboutBox
 
     Private Sub LabelProductName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblBullsHitConverter.Click
         ' The product name label and the product link open the same page.
-        System.Diagnostics.Process.Start(productSitelink)
+        System.Diagnostics.Process.Start("xdg-open", productSitelink)
     End Sub
 
     Private Sub Lnk99shit_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkBullsHitConverter.LinkClicked
-        System.Diagnostics.Process.Start(productSitelink)
+        System.Diagnostics.Process.Start("xdg-open", productSitelink)
     End Sub
 
     Private Sub LnkIxteto_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LnkIxteto.LinkClicked
-        System.Diagnostics.Process.Start(companySitelink)
+        System.Diagnostics.Process.Start("xdg-open", companySitelink)
     End Sub
 
     Private Sub AboutBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -397,7 +397,7 @@ Public Class Activation
     Private Sub RuntrialButton_Click(sender As Object, e As EventArgs) Handles btnRunTrial.Click
         My.Settings.dteLast = Now.Date
         My.Settings.Save()
-        Me.Dispose()
+        Me.Hide()
         Call converterFrm.Activate()
         Try
             dteLastStart = Now.Date
@@ -419,7 +419,7 @@ Public Class Activation
     End Sub
 
     Public Sub BuynowButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuyNow.Click
-        System.Diagnostics.Process.Start(StringExtensions.buynowSitelink)
+        System.Diagnostics.Process.Start("xdg-open", StringExtensions.buynowSitelink)
     End Sub
 
     Public Sub authorizationTxt1_TextChanged(sender As Object, e As EventArgs) Handles txtbox1Authorization.TextChanged

@@ -128,7 +128,7 @@ Public Class Converter
         ' When OpenBrowser is False the link opens outside the application; otherwise it is shown
         ' in panelDisplay. The Activation form opens with its four buttons hidden either way.
         If My.Settings.OpenBrowser = False Then
-            Process.Start(buynowSitelink)
+            Process.Start("xdg-open", buynowSitelink)
         Else
             loadBuyNowBrowser()
         End If

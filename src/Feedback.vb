@@ -52,7 +52,7 @@ Public Class Feedback
         End Try
     End Sub
 
-    Private Sub RadioButtonGeneralFeedBack_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonGeneralFeedBack_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radiobtnGeneralFeedback.CheckedChanged, radiobtnReportaProblem.CheckedChanged, radiobtnSuggestaFeature.CheckedChanged, radiobtnSuggestaProduct.CheckedChanged
         radiobtnOptionSelected = CType(sender, RadioButton)
     End Sub
 

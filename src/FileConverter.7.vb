@@ -454,6 +454,8 @@ Partial Public Class FileConverter
                 End If
                 System.Threading.Thread.Sleep(500)
             End While
+            ' Cancel kills ffmpeg and sets CancellationPending; passing it on lets the completed handler say so.
+            e.Cancel = BackGroundWorker1.CancellationPending
         Catch ex As Exception
             dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert + ex.ToString, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -479,9 +481,9 @@ Partial Public Class FileConverter
         If strStatus.ToString.IndexOf("size=") <> -1 Then
             Dim remStr As String = SubStringBetween(NoWhiteSpace(strStatus.ToString), "size=", "kB")
             Dim remTimeStr As String = SubStringBetween(NoWhiteSpace(strStatus.ToString), "time=", "bitrate")
-            ' The time= value is truncated to whole seconds, so "time=12.34" gives 12. It must
-            ' stay within 0 to Maximum for the bar to accept it.
-            Dim remTimeStrInt As Integer = Decimal.ToUInt64(remTimeStr)
+            ' The time= value is read as whole seconds, as the duration is, so "time=00:00:12.34"
+            ' gives 12. It must stay within 0 to Maximum for the bar to accept it.
+            Dim remTimeStrInt As Integer = calculateDurationInSeconds(remTimeStr)
             ' With no known duration the time cannot be scaled, so the bar is held at 50.
             If progressbarConversionStatus.Maximum = 100 Then remTimeStrInt = 50 'optional duration remtimestr-int not clear in file properties
             ' ffmpeg reports size in kB, so it is multiplied by 1024 before GetSize. For example,

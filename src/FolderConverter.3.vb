@@ -569,11 +569,11 @@ Partial Public Class FolderConverter
 
                 'Extract size
                 Dim filesize As String = StringExtensions.SubStringBetween(e.UserState.ToString.NoWhiteSpace, "size=", "kB")
-                ' The value between "time=" and "bitrate" is truncated to a whole number, e.g.
-                ' "12.84" gives 12, and is measured against the Maximum set from the duration.
+                ' The value between "time=" and "bitrate" is read as whole seconds, e.g.
+                ' "00:00:12.34" gives 12, and is measured against the Maximum set from the duration.
                 ' filesize is in kB, so it is multiplied by 1024 to get bytes: 2048 becomes
                 ' 2097152.
-                Dim processedvalue As Integer = CInt(Decimal.ToUInt64(CDec(StringExtensions.SubStringBetween(e.UserState.ToString.NoWhiteSpace, "time=", "bitrate"))))
+                Dim processedvalue As Integer = CInt(StringExtensions.calculateDurationInSeconds(StringExtensions.SubStringBetween(e.UserState.ToString.NoWhiteSpace, "time=", "bitrate")))
 
 
                 ' A Maximum of 100 stands for an unknown duration, so the bar is held at the

@@ -119,7 +119,7 @@ Partial Module UnoConversion
     ''' The store properties for storeToURL: the export filter of the output extension within the
     ''' input's family, and for .csv and .tsv the field separator.
     ''' </summary>
-    Private Function SetSavePropsValue(ByVal inputExtension As String, ByVal outputExtension As String) As unoidl.com.sun.star.beans.PropertyValue()
+    Friend Function SetSavePropsValue(ByVal inputExtension As String, ByVal outputExtension As String) As unoidl.com.sun.star.beans.PropertyValue()
         inputExtension = inputExtension.ToLower
         outputExtension = outputExtension.ToLower
         Dim family() As String = TextFamily

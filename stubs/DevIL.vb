@@ -42,6 +42,12 @@ Namespace DevIL
         End Function
         <DllImport(Library)> Private Shared Function ilGetError() As Integer
         End Function
+        <DllImport(Library)> Private Shared Sub ilRegisterOrigin(origin As Integer)
+        End Sub
+        <DllImport(Library, CharSet:=CharSet.Ansi)> Private Shared Function ilTypeFromExt(fileName As String) As Integer
+        End Function
+        <DllImport(Library, CharSet:=CharSet.Ansi)> Private Shared Function ilSave(type As Integer, fileName As String) As Byte
+        End Function
 
         Private Shared initialised As Boolean
         Private Shared ReadOnly gate As New Object
@@ -67,10 +73,15 @@ Namespace DevIL
             End SyncLock
         End Function
 
+        ''' <summary>The program builds Windows paths; libIL opens the name as it is given.</summary>
+        Private Shared Function NativePath(fileName As String) As String
+            Return fileName.Replace("\"c, IO.Path.DirectorySeparatorChar)
+        End Function
+
         ''' <summary>Reads any image that DevIL reads into a Bitmap; throws when it cannot.</summary>
         Public Shared Function LoadBitmap(fileName As String) As Bitmap
             Return WithImage(Function()
-                                 If ilLoadImage(fileName) = 0 OrElse ilConvertImage(IL_BGRA, IL_UNSIGNED_BYTE) = 0 Then
+                                 If ilLoadImage(NativePath(fileName)) = 0 OrElse ilConvertImage(IL_BGRA, IL_UNSIGNED_BYTE) = 0 Then
                                      Throw New IO.IOException("DevIL cannot read " & fileName & " (error 0x" & Hex(ilGetError()) & ")")
                                  End If
                                  Dim width As Integer = ilGetInteger(IL_IMAGE_WIDTH)
@@ -94,10 +105,15 @@ Namespace DevIL
                           Dim data As BitmapData = bitmap.LockBits(New Rectangle(0, 0, width, height), ImageLockMode.ReadOnly, PixelFormat.Format32bppArgb)
                           Try
                               ilTexImage(width, height, 1, 4, IL_BGRA, IL_UNSIGNED_BYTE, data.Scan0)
+                              ' The rows come top row first; a new DevIL image is taken as bottom row first.
+                              ilRegisterOrigin(IL_ORIGIN_UPPER_LEFT)
                           Finally
                               bitmap.UnlockBits(data)
                           End Try
-                          If ilSaveImage(fileName) = 0 Then
+                          ' ilSaveImage knows .h and .raw; DevIL's extension table adds .pnm, which ilSaveImage refuses.
+                          Dim target As String = NativePath(fileName)
+                          Dim type As Integer = ilTypeFromExt(target)
+                          If If(type = 0, ilSaveImage(target), ilSave(type, target)) = 0 Then
                               Throw New IO.IOException("DevIL cannot write " & fileName & " (error 0x" & Hex(ilGetError()) & ")")
                           End If
                           Return True

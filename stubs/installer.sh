@@ -3,16 +3,17 @@
 # part on this machine: the helper programs beside the exe (links to Debian's ffmpeg, pdftohtml and
 # LibreOffice's program folder), the registry values Language and UNO_PATH (Mono keeps
 # HKEY_LOCAL_MACHINE as files), and the presets file in the user's documents folder.
-# Usage: installer.sh APP_FOLDER [LANGUAGE_CODE]   (LANGUAGE_CODE: en, ch, fr, de, jp, ru or es)
+# Usage: installer.sh APP_PATH [LANGUAGE_CODE]   (LANGUAGE_CODE: en, ch, fr, de, jp, ru or es)
+# APP_PATH is the exe's folder as the program's App_Path() gives it, normally with a trailing "/".
 set -e
-app="$(cd "$1" && pwd)/"
+app="$1"
 language="${2:-en}"
 registry=/etc/mono/registry/LocalMachine
 
-mkdir -p "$app/Lib/FFmpeg" "$app/Lib/pdftohtml" "$app/Lib/Gooffice"
-ln -sfn "$(command -v ffmpeg)" "$app/Lib/FFmpeg/ffmpeg.exe"
-ln -sfn "$(command -v pdftohtml)" "$app/Lib/pdftohtml/pdftohtml.exe"
-ln -sfn /usr/lib/libreoffice/program "$app/Lib/Gooffice/program"
+mkdir -p "${app}Lib/FFmpeg" "${app}Lib/pdftohtml" "${app}Lib/Gooffice"
+ln -sfn "$(command -v ffmpeg)" "${app}Lib/FFmpeg/ffmpeg.exe"
+ln -sfn "$(command -v pdftohtml)" "${app}Lib/pdftohtml/pdftohtml.exe"
+ln -sfn /usr/lib/libreoffice/program "${app}Lib/Gooffice/program"
 
 # set_value KEY_PATH NAME VALUE: writes one string value, keeping the key's other values.
 set_value() {

@@ -43,12 +43,17 @@ Public Class StartTests
                         End If
                         If TypeOf form Is Converter Then
                             seen &= "|" & form.Text & "|" & String.Join("|", Descendants(form).OfType(Of TextBox).Select(Function(box) box.Text))
-                            form.Dispose()
+                            ' Closing the main window ends the process, so the start is left by an exception.
+                            Throw New OperationCanceledException(seen)
                         End If
                     Next
                 End Sub
             inspector.Start()
-            AnswerDialogs(DialogResult.OK, Sub() StartModule.Main(CType(domain.GetData("args"), String())))
+            Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
+            Try
+                AnswerDialogs(DialogResult.OK, Sub() StartModule.Main(CType(domain.GetData("args"), String())))
+            Catch ex As OperationCanceledException
+            End Try
         End Using
         domain.SetData("seen", seen)
     End Sub
@@ -81,8 +86,8 @@ Public Class StartTests
         IO.File.WriteAllText(file, "Dear reader")
         Dim seen As String = RunMain("running", "-f", file)
         Assert.Contains("11 " & BullsHitConverter.My.Resources.daysleft & "|", seen)
-        Assert.Contains("|" & file & "|", seen)
-        Assert.Contains("|" & folder & "|", RunMain("running", "-d", folder))
+        Assert.Contains(file, seen.Split("|"c))
+        Assert.Contains(folder, RunMain("running", "-d", folder).Split("|"c))
     End Sub
 
 End Class

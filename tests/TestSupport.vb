@@ -1,3 +1,5 @@
+Imports BullsHitConverter
+
 Public Module TestSupport
 
     ''' <summary>
@@ -23,12 +25,14 @@ Public Module TestSupport
 
     ''' <summary>
     ''' Does for the test binaries' folder what the installer does for the program's: runs the
-    ''' installer stand-in there and gives the office's folder to the UNO bridge.
+    ''' installer stand-in for the folder as App_Path gives it and gives the office's folder to the
+    ''' UNO bridge.
     ''' </summary>
     Public Sub PretendInstalled()
-        Dim app As String = AppDomain.CurrentDomain.BaseDirectory
-        Using installer As Process = Process.Start("bash", String.Format("""{0}../../../../stubs/installer.sh"" ""{0}""", app))
-            installer.WaitForExit()
+        Dim app As String = FileOperations.App_Path()
+        Dim installer As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "installer.sh")
+        Using install As Process = Process.Start("bash", String.Format("""{0}"" ""{1}""", installer, app))
+            install.WaitForExit()
         End Using
         Environment.SetEnvironmentVariable("UNO_PATH", app & "Lib/Gooffice/program")
     End Sub

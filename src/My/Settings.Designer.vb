@@ -224,7 +224,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("AVI - MPEG-4 640x480")> _
         Public Property AVI() As String
             Get
                 Return CType(Me("AVI"), String)
@@ -235,7 +235,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Android - H.264 480x320")> _
         Public Property Android() As String
             Get
                 Return CType(Me("Android"), String)
@@ -246,7 +246,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("BlackBerry - MPEG-4 480x360")> _
         Public Property Blackberry() As String
             Get
                 Return CType(Me("Blackberry"), String)
@@ -257,7 +257,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Bravia - H.264 1280x720")> _
         Public Property Bravia() As String
             Get
                 Return CType(Me("Bravia"), String)
@@ -268,7 +268,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("DV - PAL 720x576")> _
         Public Property DV() As String
             Get
                 Return CType(Me("DV"), String)
@@ -279,7 +279,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("DVD - PAL 720x576")> _
         Public Property Dvd() As String
             Get
                 Return CType(Me("Dvd"), String)
@@ -290,7 +290,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("LG - MPEG-4 320x240")> _
         Public Property Lg() As String
             Get
                 Return CType(Me("Lg"), String)
@@ -301,7 +301,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Mobile - H.263 176x144")> _
         Public Property Mobile() As String
             Get
                 Return CType(Me("Mobile"), String)
@@ -312,7 +312,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("MP3 - 128 kbps")> _
         Public Property Mp3() As String
             Get
                 Return CType(Me("Mp3"), String)
@@ -323,7 +323,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("MPG - MPEG-1 352x288")> _
         Public Property Mpg() As String
             Get
                 Return CType(Me("Mpg"), String)
@@ -334,7 +334,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Nokia - MPEG-4 VGA")> _
         Public Property Nokia() As String
             Get
                 Return CType(Me("Nokia"), String)
@@ -345,7 +345,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Palm - MPEG-4 480x320")> _
         Public Property Palm() As String
             Get
                 Return CType(Me("Palm"), String)
@@ -356,7 +356,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("PS3 - H.264 1280x720")> _
         Public Property Ps3() As String
             Get
                 Return CType(Me("Ps3"), String)
@@ -367,7 +367,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("PSP - H.264 480x272")> _
         Public Property Psp() As String
             Get
                 Return CType(Me("Psp"), String)
@@ -378,7 +378,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("QuickTime - H.264 640x480")> _
         Public Property QuickTime() As String
             Get
                 Return CType(Me("QuickTime"), String)
@@ -389,7 +389,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Rockbox - MPEG-2 320x240")> _
         Public Property Rockbox() As String
             Get
                 Return CType(Me("Rockbox"), String)
@@ -400,7 +400,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("WMA - 128 kbps")> _
         Public Property Wma() As String
             Get
                 Return CType(Me("Wma"), String)
@@ -411,7 +411,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("WMV - 640x480")> _
         Public Property Wmv() As String
             Get
                 Return CType(Me("Wmv"), String)
@@ -422,7 +422,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Zen - MPEG-4 320x240")> _
         Public Property Zen() As String
             Get
                 Return CType(Me("Zen"), String)
@@ -433,7 +433,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("AAC - 128 kbps")> _
         Public Property aac() As String
             Get
                 Return CType(Me("aac"), String)
@@ -444,7 +444,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("FLAC - lossless")> _
         Public Property flac() As String
             Get
                 Return CType(Me("flac"), String)
@@ -455,7 +455,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("FLV - Flash video 320x240")> _
         Public Property flv() As String
             Get
                 Return CType(Me("flv"), String)
@@ -466,7 +466,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("iPod - H.264 320x240")> _
         Public Property ipoditunes() As String
             Get
                 Return CType(Me("ipoditunes"), String)
@@ -477,7 +477,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("MKV - H.264 1280x720")> _
         Public Property mkv() As String
             Get
                 Return CType(Me("mkv"), String)
@@ -488,7 +488,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("MP2 - 192 kbps")> _
         Public Property mp2() As String
             Get
                 Return CType(Me("mp2"), String)
@@ -499,7 +499,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("MP4 - H.264 640x480")> _
         Public Property mp4() As String
             Get
                 Return CType(Me("mp4"), String)
@@ -510,7 +510,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("OGG - Vorbis audio 128 kbps")> _
         Public Property ogg() As String
             Get
                 Return CType(Me("ogg"), String)
@@ -521,7 +521,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("RM - RealVideo 320x240")> _
         Public Property rm() As String
             Get
                 Return CType(Me("rm"), String)
@@ -532,7 +532,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("SWF - Flash 320x240")> _
         Public Property swf() As String
             Get
                 Return CType(Me("swf"), String)
@@ -543,7 +543,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("3GP - H.263 176x144")> _
         Public Property threegp() As String
             Get
                 Return CType(Me("threegp"), String)
@@ -554,7 +554,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("VCD - PAL 352x288")> _
         Public Property vcd() As String
             Get
                 Return CType(Me("vcd"), String)
@@ -565,7 +565,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("VOB - DVD PAL 720x576")> _
         Public Property vob() As String
             Get
                 Return CType(Me("vob"), String)
@@ -576,7 +576,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("WAV - PCM 44100 Hz")> _
         Public Property wav() As String
             Get
                 Return CType(Me("wav"), String)
