@@ -206,13 +206,14 @@ Public Class AVSettings
 
 #End Region
     ''' <summary>
-    ''' The programmatic click fills the list. The handler is then called directly because
-    ''' reselecting the same item raises no SelectedIndexChanged.
+    ''' The click handler fills the list; it is called directly, as a PerformClick does nothing
+    ''' while the form is hidden (the User settings tab). The selection handler is then called
+    ''' directly because reselecting the same item raises no SelectedIndexChanged.
     ''' </summary>
     Public Sub AVSettings_LoadWithSelection()
         setOptionsToDefault()
         btnForSubOption = btnAvi
-        btnForSubOption.PerformClick()
+        btnOption_Click(btnForSubOption, Nothing)
         Dim subDefaultOption As String = FileConverter.getDefaultConversionSubParameters(btnForSubOption.Text)
         If subDefaultOption = "" Then
             listboxSubOptions.SetSelected(0, True)

@@ -11,8 +11,19 @@ language="${2:-en}"
 registry=/etc/mono/registry/LocalMachine
 
 mkdir -p "${app}Lib/FFmpeg" "${app}Lib/pdftohtml" "${app}Lib/Gooffice"
-ln -sfn "$(command -v ffmpeg)" "${app}Lib/FFmpeg/ffmpeg.exe"
-ln -sfn "$(command -v pdftohtml)" "${app}Lib/pdftohtml/pdftohtml.exe"
+# The program hands its helper programs Windows paths (dir\name.mp3); each wrapper turns the
+# backslashes into slashes and runs Debian's program.
+wrap() {
+  rm -f "$1"
+  cat > "$1" <<EOF
+#!/usr/bin/env bash
+args=(); for a in "\$@"; do args+=("\${a//\\\\//}"); done
+exec $2 "\${args[@]}"
+EOF
+  chmod +x "$1"
+}
+wrap "${app}Lib/FFmpeg/ffmpeg.exe" "$(command -v ffmpeg)"
+wrap "${app}Lib/pdftohtml/pdftohtml.exe" "$(command -v pdftohtml)"
 ln -sfn /usr/lib/libreoffice/program "${app}Lib/Gooffice/program"
 
 # set_value KEY_PATH NAME VALUE: writes one string value, keeping the key's other values.

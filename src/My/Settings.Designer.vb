@@ -14,6 +14,16 @@ Namespace My
             End Get
         End Property
 
+        ''' <summary>
+        ''' Mono writes an empty value for every setting that still holds its default; setting each one
+        ''' to its own value before saving keeps the defaults that are not being changed.
+        ''' </summary>
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each setting As Global.System.Configuration.SettingsProperty In Me.Properties
+                Me(setting.Name) = Me(setting.Name)
+            Next
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("False")> _
         Public Property OnTrial() As Boolean
