@@ -225,7 +225,7 @@ Partial Public Class FileConverter
       Try
          ' The same Process object is reused, so StartInfo is set again before each start.
          With pdftohtmlProcess.StartInfo
-            .Arguments = filenamearguments.Replace("\", "/")
+            .Arguments = filenamearguments
             .FileName = pdftohtmlPath
             .CreateNoWindow = True
             .UseShellExecute = False

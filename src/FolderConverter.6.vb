@@ -152,7 +152,7 @@ Partial Public Class FolderConverter
             ' StartInfo is set on the shared pdftohtmlProcess instance, so btnCancel_Click can
             ' kill this same process.
             processStartinfo = pdftohtmlProcess.StartInfo
-            processStartinfo.Arguments = SourceFilePathArgs.Replace("\", "/")
+            processStartinfo.Arguments = SourceFilePathArgs
             processStartinfo.FileName = StringExtensions.pdftohtmlPath
             processStartinfo.CreateNoWindow = True
             ' With UseShellExecute False, FileName is started directly, and CreateNoWindow only

@@ -4,7 +4,7 @@ Imports BullsHitConverter
 
 ''' <summary>
 ''' Audio and video: the AV settings dialog over a copy of the shipped Presets.xml, and conversions
-''' through the File view's ffmpeg worker (Debian's ffmpeg found on PATH).
+''' through the File view's ffmpeg worker (Debian's ffmpeg, laid beside the program as the installer does).
 ''' </summary>
 Public Class AudioVideoTests
 
@@ -16,7 +16,7 @@ Public Class AudioVideoTests
         StringExtensions.presetsXmlOriginalLocation = Path.Combine(folder, "PresetsOriginal.xml")
         File.Copy(shipped, StringExtensions.presetsXmlLocation)
         File.Copy(shipped, StringExtensions.presetsXmlOriginalLocation)
-        StringExtensions.ffmpegPath = "ffmpeg"
+        PretendInstalled()
         Return folder
     End Function
 

@@ -7,13 +7,7 @@ Imports BullsHitConverter
 Public Class DocumentTests
 
     Private Shared Function NewFolder() As String
-        ' The test AppDomain's base folder has no trailing separator, so App_Path() & "Lib\..." would
-        ' miss the folder: the paths are set here as the program's folder would give them.
-        Dim app As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
-        Run("bash", String.Format("""{0}../../../../stubs/installer.sh"" ""{0}""", app))
-        StringExtensions.sofficedirectoryPath = app & "Lib\Gooffice\program"
-        StringExtensions.pdftohtmlPath = app & "Lib\pdftohtml\pdftohtml.exe"
-        Environment.SetEnvironmentVariable("UNO_PATH", app & "Lib/Gooffice/program")
+        PretendInstalled()
         BullsHitConverter.My.Settings.afterConversion = 0
         BullsHitConverter.My.Settings.OpenConvertedFile = False
         BullsHitConverter.My.Settings.OpenConvertedFolder = False

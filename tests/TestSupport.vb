@@ -28,10 +28,10 @@ Public Module TestSupport
     ''' installer stand-in for the folder as App_Path gives it and gives the office's folder to the
     ''' UNO bridge.
     ''' </summary>
-    Public Sub PretendInstalled()
+    Public Sub PretendInstalled(Optional ByVal language As String = "en")
         Dim app As String = FileOperations.App_Path()
         Dim installer As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "installer.sh")
-        Using install As Process = Process.Start("bash", String.Format("""{0}"" ""{1}""", installer, app))
+        Using install As Process = Process.Start("bash", String.Format("""{0}"" ""{1}"" {2}", installer, app, language))
             install.WaitForExit()
         End Using
         Environment.SetEnvironmentVariable("UNO_PATH", app & "Lib/Gooffice/program")
