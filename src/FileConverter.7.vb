@@ -596,7 +596,7 @@ Partial Public Class FileConverter
     Public Function openConvertedFile(ByVal fileToOpen As Object) As Object
         Try
             If IO.File.Exists(fileToOpen) Then
-                Process.Start(fileToOpen)
+                Process.Start("xdg-open", """" & fileToOpen & """")
                 Return True
             End If
             dlgMsgBox.DlgMsgBox_show(My.Resources.ErrorinConversion, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

@@ -38,8 +38,9 @@ Public Module FeedbackServer
         Dim target As String = request.Split(" "c)(1)
         Do While reader.ReadLine() <> ""
         Loop
-        If Not target.Contains("?") Then
-            ' Not a feedback (e.g. another program's request through the same proxy setting).
+        If Not target.Contains("/feedback.php?") Then
+            ' Not a feedback: another request through the same proxy setting, such as the web shop,
+            ' which gets no page.
             Dim notFound As Byte() = Encoding.ASCII.GetBytes("HTTP/1.1 404 Not Found" & vbCrLf & "Content-Length: 0" & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
             stream.Write(notFound, 0, notFound.Length)
             Return
