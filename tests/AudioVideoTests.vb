@@ -20,15 +20,6 @@ Public Class AudioVideoTests
         Return folder
     End Function
 
-    Private Shared Function Run(ByVal program As String, ByVal args As String) As String
-        Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using p As Process = Process.Start(info)
-            Dim output As String = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return output.Trim()
-        End Using
-    End Function
-
     <Fact>
     Public Sub Dialog_parses_a_preset_and_rewrites_it_with_the_chosen_options()
         UsePresets()

@@ -96,4 +96,21 @@ Public Class CoreRulesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub After_a_conversion_the_chosen_action_runs()
+        Dim settings As BullsHitConverter.My.MySettings = BullsHitConverter.My.Settings
+        Dim after As Integer = settings.afterConversion
+        Try
+            settings.afterConversion = 1
+            Assert.Equal({BullsHitConverter.My.Resources.Finishedconversionsuccessfully}, AnswerDialogs(DialogResult.OK, AddressOf FileOperations.processAfterConversion))
+            ' Nothing, hibernate and standby return quietly (this machine does not suspend).
+            For Each action As Integer In {0, 3, 4}
+                settings.afterConversion = action
+                Assert.Empty(AnswerDialogs(DialogResult.OK, AddressOf FileOperations.processAfterConversion))
+            Next
+        Finally
+            settings.afterConversion = after
+        End Try
+    End Sub
+
 End Class

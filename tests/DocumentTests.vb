@@ -16,15 +16,6 @@ Public Class DocumentTests
         Return folder
     End Function
 
-    Private Shared Function Run(ByVal program As String, ByVal args As String) As String
-        Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using p As Process = Process.Start(info)
-            Dim output As String = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return output
-        End Using
-    End Function
-
     ''' <summary>Lets the office store a presentation (from flat XML) as .odp or a drawing (from SVG) as .odg.</summary>
     Private Shared Function OfficeFile(ByVal folder As String, ByVal family As String, ByVal text As String) As String
         Dim flat As String = Path.Combine(folder, If(family = "presentation", "in.fodp", "in.svg"))

@@ -37,4 +37,16 @@ Public Module TestSupport
         Environment.SetEnvironmentVariable("UNO_PATH", app & "Lib/Gooffice/program")
     End Sub
 
+    ''' <summary>
+    ''' Runs a program of this machine (ffmpeg, ffprobe, pdftotext, ...) and gives what it printed.
+    ''' </summary>
+    Public Function Run(ByVal program As String, ByVal args As String) As String
+        Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using p As Process = Process.Start(info)
+            Dim output As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return output.Trim()
+        End Using
+    End Function
+
 End Module
