@@ -31,7 +31,7 @@ set_value() {
   local file="$registry/$1/values.xml"
   mkdir -p "$(dirname "$file")"
   [ -f "$file" ] || echo '<values>' > "$file"
-  perl -0pi -e "s{<value name=\"$2\"\\s+type=\"string\">[^<]*</value>\\s*}{}; s{</values>\\s*}{}" "$file"
+  perl -0pi -e "s{<values\\s*/>}{<values>}; s{<value name=\"$2\"\\s+type=\"string\">[^<]*</value>\\s*}{}; s{</values>\\s*}{}" "$file"
   printf '<value name="%s" type="string">%s</value>\n</values>\n' "$2" "$3" >> "$file"
 }
 set_value "software/ixteto/bullshit converter/v2.1" Language "$language"

@@ -15,7 +15,7 @@ Public Class LanguageTests
     Public Sub The_stored_or_installed_language_switches_the_messages()
         Dim french() As String = Start("French", "en", "Light Blue")
         Assert.Equal("Il vous reste 11 jours d'essai", french(1))
-        Assert.Equal("Voulez-vous vraiment quitter l'application" & ChrW(160) & "?", french(3))
+        Assert.Equal("Voulez-vous vraiment quitter l'application" & ChrW(160) & "?", french(4))
         Assert.Equal("您还有 11 天试用期", Start("Chinese", "en", "Light Blue")(1))
         Assert.Equal("Sie haben noch 11 Tage Testzeit", Start("", "de", "Light Blue")(1))
     End Sub
@@ -25,6 +25,11 @@ Public Class LanguageTests
         Dim russian() As String = Start("Russian", "en", "Pink Flower")
         Assert.Equal("У вас осталось 11 дн. пробного периода", russian(1))
         Assert.Equal("DarkRed", russian(2))
+    End Sub
+
+    <Fact>
+    Public Sub The_forms_own_captions_follow_the_language()
+        Assert.Equal("終了", Start("Japanese", "en", "Light Blue")(3))
     End Sub
 
 End Class

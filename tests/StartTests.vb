@@ -29,7 +29,7 @@ Public Class StartTests
         Dim file As String = Path.Combine(folder, "letter.txt")
         IO.File.WriteAllText(file, "Dear reader")
         Dim seen() As String = RunMain("running", "-f", file)
-        Assert.EndsWith("11 " & BullsHitConverter.My.Resources.daysleft, seen(3))
+        Assert.EndsWith("11 " & BullsHitConverter.My.Resources.daysleft, seen(4))
         Assert.Contains(file, seen)
         Assert.Contains(folder, RunMain("running", "-d", folder))
     End Sub

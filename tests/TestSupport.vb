@@ -53,7 +53,7 @@ Public Module TestSupport
     ''' Runs the program's Main as a start does, each time in a new application domain (Main starts
     ''' the office connection thread, which can be started once per domain), with no trial ("none"), a
     ''' "running" or an "expired" one, the stored language and theme and the installer's language.
-    ''' Gives what the activation window showed (its trial buttons, its label, its Quit button's colour);
+    ''' Gives what the activation window showed (its trial buttons, its label, its Quit button's colour and caption);
     ''' with arguments, Run Trial is clicked and the main window's title and text boxes follow; last
     ''' comes what the message boxes said.
     ''' </summary>
@@ -97,6 +97,7 @@ Public Module TestSupport
                             seen.Add("start=" & activation.btnStartTrial.Visible & " run=" & activation.btnRunTrial.Visible)
                             seen.Add(activation.TrialUpdateLabel.Text)
                             seen.Add(activation.btnQuit.BackColor.Name)
+                            seen.Add(activation.btnQuit.Text)
                             If args.Length > 0 Then
                                 activation.BeginInvoke(New Action(AddressOf activation.btnRunTrial.PerformClick))
                             Else
