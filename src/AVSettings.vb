@@ -553,6 +553,8 @@ Public Class AVSettings
         End Try
     End Function
     Private Sub btnApplyPresets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApplyPresets.Click
+        ' With no preset selected there is nothing to apply the options to.
+        If listboxSubOptions.SelectedItem = Nothing Then Exit Sub
         avconversionParametersFrmListBox = getAVConversionParameters(listboxSubOptions.SelectedItem.ToString)
         Dim userEnteredConversionParameters As Object = setUserEnteredConversionParameterWithPreset(structAVconversionParametersValue)
         ' Only the parameter part before the first comma is written back to the XML.
@@ -871,6 +873,8 @@ Public Class AVSettings
         Catch ex As Exception
             dlgMsgBox.DlgMsgBox_show(ex.ToString)
             Return ""
+        Finally
+            myProcess.Dispose()
         End Try
 
     End Function

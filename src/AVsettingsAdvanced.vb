@@ -193,17 +193,19 @@ Public Class AVsettingsAdvanced
     End Function
 
     Private Sub textboxSecondsMinutesLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtboxStartTimeSeconds.Leave, txtboxStartTimeMinute.Leave
-        ' All three boxes must hold numbers here. Any fraction is dropped, e.g. 12.9 becomes 12.
-        Dim secs As Integer = CInt(Decimal.ToUInt64(CDec(txtboxStartTimeSeconds.Text)))
-        Dim mins As Integer = CInt(Decimal.ToUInt64(CDec(txtboxStartTimeMinute.Text)))
-        Dim hour As Integer = CInt(Decimal.ToUInt64(CDec(txtboxStartTimeHour.Text)))
+        ' An empty box or a lone decimal point counts as 0. Any fraction is dropped, e.g. 12.9
+        ' becomes 12.
+        Dim secs As Integer = CInt(Decimal.ToUInt64(CDec(Val(txtboxStartTimeSeconds.Text))))
+        Dim mins As Integer = CInt(Decimal.ToUInt64(CDec(Val(txtboxStartTimeMinute.Text))))
+        Dim hour As Integer = CInt(Decimal.ToUInt64(CDec(Val(txtboxStartTimeHour.Text))))
 
         ' Only one carry is done per leave: 75 seconds becomes 15 and the minute goes up by 1.
-        If secs > 60 Then
+        If secs >= 60 Then
             txtboxStartTimeSeconds.Text = secs - 60
-            txtboxStartTimeMinute.Text = mins + 1
+            mins += 1
+            txtboxStartTimeMinute.Text = mins
         End If
-        If mins > 60 Then
+        If mins >= 60 Then
             txtboxStartTimeMinute.Text = mins - 60
             ' Hours stop at 99. Past that, minutes and seconds are set to 59:59 instead of
             ' carrying into an hour of 100.

@@ -187,6 +187,8 @@ Public NotInheritable Class AboutBox
 
             End With
             strSMTPServer.Equals(String.Empty)
+            ' Releases the attached files.
+            _mail.Dispose()
 
         Catch ex As Exception
             dlgMsgBox.DlgMsgBox_show(ex.ToString)

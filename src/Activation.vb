@@ -21,7 +21,7 @@ Public Class Activation
     Public Const MF_BYPOSITION = &H400
     Public Const MF_REMOVE = &H1000
     Public Const MF_DISABLED = &H2
-    Public Declare Function RemoveMenu Lib "user32" (ByVal hMenu As IntPtr, ByVal nPosition As Integer, ByVal wFlags As Long) As IntPtr
+    Public Declare Function RemoveMenu Lib "user32" (ByVal hMenu As IntPtr, ByVal nPosition As Integer, ByVal wFlags As Integer) As IntPtr
     Public Declare Function GetSystemMenu Lib "user32" (ByVal hWnd As IntPtr, ByVal bRevert As Boolean) As IntPtr
     Public Declare Function GetMenuItemCount Lib "user32" (ByVal hMenu As IntPtr) As Integer
     Public Declare Function DrawMenuBar Lib "user32" (ByVal hwnd As IntPtr) As Boolean

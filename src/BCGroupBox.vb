@@ -30,21 +30,29 @@ Public Class BCGroupBox
         path.AddArc(New Rectangle(0, Me.Height - 18, 16, 16), 90, 90)
         path.AddLine(0, 17, 0, Me.Height - 17)
 
-        e.Graphics.FillPath(New SolidBrush(Me.BackColor), path)
+        Using fill As New SolidBrush(Me.BackColor)
+            e.Graphics.FillPath(fill, path)
+        End Using
         e.Graphics.DrawPath(pen, path)
 
         Dim SF As SizeF = e.Graphics.MeasureString(Me.Text, Me.Font)
-        e.Graphics.FillRectangle(New SolidBrush(Color.Transparent), 16, 2, SF.Width, SF.Height + 4)
+        Using clear As New SolidBrush(Color.Transparent)
+            e.Graphics.FillRectangle(clear, 16, 2, SF.Width, SF.Height + 4)
+        End Using
         ' Covers the top border under the caption with the back color, leaving a gap from x 16 to
         ' 16 plus the text width.
-        e.Graphics.DrawLine(New Pen(Me.BackColor), 16, 9, 16 + SF.Width, 9)
-        e.Graphics.DrawString(Me.Text, Me.Font, New SolidBrush(Me.ForeColor), 18, 3)
+        Using gap As New Pen(Me.BackColor), text As New SolidBrush(Me.ForeColor)
+            e.Graphics.DrawLine(gap, 16, 9, 16 + SF.Width, 9)
+            e.Graphics.DrawString(Me.Text, Me.Font, text, 18, 3)
+        End Using
         path.Dispose()
         pen.Dispose()
     End Sub
 
     Protected Overrides Sub OnPaintBackground(ByVal pevent As System.Windows.Forms.PaintEventArgs)
-        pevent.Graphics.FillRectangle(New SolidBrush(Me.Parent.BackColor), pevent.ClipRectangle)
+        Using fill As New SolidBrush(Me.Parent.BackColor)
+            pevent.Graphics.FillRectangle(fill, pevent.ClipRectangle)
+        End Using
     End Sub
 
 

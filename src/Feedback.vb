@@ -100,11 +100,8 @@ Public Class Feedback
         If strSubject = Nothing Then
             strSubject = radiobtnGeneralFeedback.Text.ToString
         End If
-        ' A raw "&" would split the description into extra query parameters and a "#" would cut
-        ' off the rest of the URL, so both are replaced.
-        strFeedBackContent = strFeedBackContent.Replace("&", "_")
-        strFeedBackContent = strFeedBackContent.Replace("#", "-")
-        Dim urlParameter As String = "lang=" & StartModule.langCurrently & "&name=" & strName & "&mailid=" & strMailid & "&subject=" & strSubject & "&description=" & strFeedBackContent & "&version=" & StringExtensions.VersionNo & StringExtensions.Buildid & "&sn=" & Serialkey & "&ak=" & strActsn
+        ' Each value is URL-encoded, so "&", "+", "%", "=" and "#" reach the site as typed.
+        Dim urlParameter As String = "lang=" & StartModule.langCurrently & "&name=" & Uri.EscapeDataString(strName) & "&mailid=" & Uri.EscapeDataString(strMailid) & "&subject=" & Uri.EscapeDataString(strSubject) & "&description=" & Uri.EscapeDataString(strFeedBackContent) & "&version=" & StringExtensions.VersionNo & StringExtensions.Buildid & "&sn=" & Serialkey & "&ak=" & strActsn
 
         ' The background thread reads this field, so it must be assigned before the thread is
         ' started below.

@@ -173,18 +173,15 @@ Partial Public Class FileConverter
         Try
             textboxSourcePath.Text = inputSelectedFile
             lblFileNameValue.Text = Path.GetFileNameWithoutExtension(inputSelectedFile)
-            ' For a file with no extension GetExtension returns an empty string and Remove throws;
-            ' the Catch then shows the error, and the fields below keep their previous values
-            ' while the path and name are already updated.
-            lblFileTypeValue.Text = Path.GetExtension(inputSelectedFile).Remove(0, 1)
+            ' The extension without its dot; a file with no extension gets an empty type.
+            lblFileTypeValue.Text = Path.GetExtension(inputSelectedFile).TrimStart("."c)
             ' FileInfo.Length throws if the file no longer exists, which also ends the update
             ' here.
             lblFileLengthValue.Text = FileOperations.GetSize(New FileInfo(inputSelectedFile).Length)
             Dim t As Date = File.GetLastWriteTime(inputSelectedFile)
             ' "m" is the month/day pattern, so with an en-US culture a file written at 14:05:09 on
-            ' 5 March 2024 shows as "March 5 2024 14:5:9", since the time parts are not
-            ' zero-padded.
-            lblLastModifiedValue.Text = t.ToString("m") & " " & t.Year.ToString & " " & t.Hour.ToString & ":" & t.Minute.ToString & ":" & t.Second.ToString
+            ' 5 March 2024 shows as "March 5 2024 14:05:09".
+            lblLastModifiedValue.Text = t.ToString("m") & " " & t.Year.ToString & " " & t.Hour.ToString & ":" & t.Minute.ToString("00") & ":" & t.Second.ToString("00")
             ' The proposed destination is the source path without its extension, e.g.
             ' C:\in\song.mp3 becomes C:\in\song.
             textboxDestinationPath.Text = Path.GetDirectoryName(inputSelectedFile) + "\" + Path.GetFileNameWithoutExtension(inputSelectedFile)
@@ -238,18 +235,19 @@ Partial Public Class FileConverter
     ''' <remarks></remarks>
     Private Sub bOutputBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOutputBrowse.Click
         Try
-            Dim sfd As New SaveFileDialog
-            ' Lists all files, whatever their type.
-            sfd.Filter = "*.*|*.*"
-            ' Starts the save dialog on the source file name without its extension.
-            sfd.FileName = Path.GetFileNameWithoutExtension(textboxSourcePath.Text)
-            Dim result As DialogResult = Nothing
-            result = sfd.ShowDialog
-            If result = Windows.Forms.DialogResult.OK Then
-                ' Only the folder and base name are kept, so any extension typed in the dialog is
-                ' dropped, e.g. D:\out\clip.avi becomes D:\out\clip.
-                textboxDestinationPath.Text = Path.GetDirectoryName(sfd.FileName) + "\" + Path.GetFileNameWithoutExtension(sfd.FileName)
-            End If
+            Using sfd As New SaveFileDialog
+                ' Lists all files, whatever their type.
+                sfd.Filter = "*.*|*.*"
+                ' Starts the save dialog on the source file name without its extension.
+                sfd.FileName = Path.GetFileNameWithoutExtension(textboxSourcePath.Text)
+                Dim result As DialogResult = Nothing
+                result = sfd.ShowDialog
+                If result = Windows.Forms.DialogResult.OK Then
+                    ' Only the folder and base name are kept, so any extension typed in the dialog is
+                    ' dropped, e.g. D:\out\clip.avi becomes D:\out\clip.
+                    textboxDestinationPath.Text = Path.GetDirectoryName(sfd.FileName) + "\" + Path.GetFileNameWithoutExtension(sfd.FileName)
+                End If
+            End Using
         Catch ex As Exception
             dlgMsgBox.DlgMsgBox_show(ex.ToString)
         End Try

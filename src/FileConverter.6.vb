@@ -387,9 +387,9 @@ Partial Public Class FileConverter
             Case ".aiff"
                 Return audio
             Case ".asf"
-                Return audio
+                Return video
             Case ".3g2"
-                Return audio
+                Return video
             Case ".wma"
                 Return audio
             Case ".wav"

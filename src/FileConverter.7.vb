@@ -299,6 +299,7 @@ Partial Public Class FileConverter
             'devil.net image conversion 
             Dim imgInputBitmap As System.Drawing.Bitmap = DevIL.DevIL.LoadBitmap(FromFile)
             DevIL.DevIL.SaveBitmap(ToFile, imgInputBitmap)
+            imgInputBitmap.Dispose()
             Return True
         Catch ex As Exception
             dlgMsgBox.DlgMsgBox_show(My.Resources.ErrorinConversion, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -457,7 +458,8 @@ Partial Public Class FileConverter
             ' Cancel kills ffmpeg and sets CancellationPending; passing it on lets the completed handler say so.
             e.Cancel = BackGroundWorker1.CancellationPending
         Catch ex As Exception
-            dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert + ex.ToString, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            ' RunWorkerCompleted shows the error on the form's thread.
+            Throw
         End Try
     End Sub
 
@@ -502,7 +504,7 @@ Partial Public Class FileConverter
             If e.Cancelled = True Then
                 dlgMsgBox.DlgMsgBox_show(My.Resources.Conversionprocesscancelled, My.Resources.Warning, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ElseIf e.Error IsNot Nothing Then
-                dlgMsgBox.DlgMsgBox_show(e.Result.ToString)
+                dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert + e.Error.ToString, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Else
                 If My.Settings.OpenConvertedFile Then
                     updateProgressStatus(progressbarConversionStatus.Maximum, My.Resources.Openingconvertedfile)
@@ -517,7 +519,9 @@ Partial Public Class FileConverter
         flowpanelFileConversions.Enabled = True
         btnInputBrowse.Enabled = True
         closeProgressStatus()
-        processAfterConversion()
+        ' The after-conversion action (message, exit, standby, hibernate, shutdown) follows a
+        ' finished conversion only.
+        If Not e.Cancelled AndAlso e.Error Is Nothing Then processAfterConversion()
     End Sub
 
 

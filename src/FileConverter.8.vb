@@ -146,11 +146,11 @@ Partial Public Class FileConverter
       Dim FileConversionType As String = Params(0)
       Dim filepathinput As String = Params(1)
 
-      ' Exceptions are caught here, so RunWorkerCompleted gets no Error for a failed conversion.
+      ' Exceptions are raised again, so RunWorkerCompleted shows them on the form's thread.
       Try
          UnoConversion.OOOConvert(FileConversionType, filepathinput)
       Catch ex As Exception
-         dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert & ex.ToString, My.Resources.strError, MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+         Throw
       End Try
    End Sub
 
@@ -166,8 +166,8 @@ Partial Public Class FileConverter
          If e.Cancelled = True Then
             dlgMsgBox.DlgMsgBox_show(My.Resources.Conversionprocesscancelled, My.Resources.Warning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
          ElseIf e.Error Is Nothing Then
-            ' My.Settings.tempfile was set by BackgroundWorkerImage_DoWork before loading, so it
-            ' holds the output path even when the conversion failed.
+            ' My.Settings.tempfile was set by BackgroundWorkerImage_DoWork, so it holds the output
+            ' path.
             If My.Settings.OpenConvertedFile Then   '' open converted file 
                updateProgressStatus(progressbarConversionStatus.Maximum, My.Resources.Openingconvertedfile)
                openConvertedFile(My.Settings.tempfile)
@@ -175,7 +175,7 @@ Partial Public Class FileConverter
             ' Runs after the file is opened, because it may shut down, suspend or end the program.
             processAfterConversion()
          Else
-            dlgMsgBox.DlgMsgBox_show(e.Result.ToString())
+            dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert & e.Error.ToString, My.Resources.strError, MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
          End If
       Catch ex As Exception
          dlgMsgBox.DlgMsgBox_show(ex.ToString())
@@ -202,7 +202,7 @@ Partial Public Class FileConverter
          ElseIf e.Error Is Nothing Then
 
          Else
-            dlgMsgBox.DlgMsgBox_show(e.Result.ToString())
+            dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert & e.Error.ToString, My.Resources.strError, MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
          End If
       Catch ex As Exception
          dlgMsgBox.DlgMsgBox_show(ex.ToString())
@@ -239,7 +239,8 @@ Partial Public Class FileConverter
          '' pdftohtml writes its html output with an s appended to the file name
          tmpHtmlFile = Path.GetDirectoryName(filepathinput) & "\" & Path.GetFileNameWithoutExtension(filepathinput) & "s.html"
       Catch ex As Exception
-         dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert & ex.ToString, My.Resources.strError, MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+         ' RunWorkerCompleted shows the error on the form's thread.
+         Throw
       End Try
 
    End Sub
@@ -259,9 +260,12 @@ Partial Public Class FileConverter
       Try
          bitmap = DevIL.DevIL.LoadBitmap(filepathinput)
          DevIL.DevIL.SaveBitmap(filepathoutput, bitmap)
+         bitmap.Dispose()
+         ' Cancel cannot stop DevIL midway; passing it on lets the completed handler say so.
+         e.Cancel = BackgroundWorkerImage.CancellationPending
       Catch ex As Exception
-         dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert & ex.ToString, My.Resources.strError, MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-
+         ' RunWorkerCompleted shows the error on the form's thread and opens nothing.
+         Throw
       End Try
    End Sub
 

@@ -526,17 +526,9 @@ Partial Public Class FolderConverter
 
 
         Catch ex As Exception
-            dlgMsgBox.DlgMsgBox_show(ex.ToString, My.Resources.Warning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            'Enable user selections
-            flowpanelFldrConversions.Enabled = True
-            btnFrmfldBrowse.Enabled = True
-            textboxDestinationFolder.Enabled = True
-            comboboxFromFileType.Enabled = True
-            btnToFldrBrowse.Enabled = True
-            btnCancel.Hide()
-
-            'Now close the progress status
-            closeProgressStatus()
+            ' This runs on the worker's thread: RunWorkerCompleted shows the error on the form's
+            ' thread, and the conversion loop enables the user selections again when it ends.
+            Throw
         End Try
 
     End Sub

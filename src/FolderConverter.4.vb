@@ -308,13 +308,14 @@ Partial Public Class FolderConverter
 
     Private Sub btnToBrowse_Click(sender As Object, e As EventArgs) Handles btnToFldrBrowse.Click
         Try
-            Dim foldertoconvert As New FolderBrowserDialog
+            Using foldertoconvert As New FolderBrowserDialog
 
-            ' On Cancel the destination keeps its current value, which is the source folder unless
-            ' it was changed.
-            If foldertoconvert.ShowDialog() = DialogResult.OK Then
-                textboxDestinationFolder.Text = foldertoconvert.SelectedPath
-            End If
+                ' On Cancel the destination keeps its current value, which is the source folder
+                ' unless it was changed.
+                If foldertoconvert.ShowDialog() = DialogResult.OK Then
+                    textboxDestinationFolder.Text = foldertoconvert.SelectedPath
+                End If
+            End Using
         Catch ex As Exception
             dlgMsgBox.DlgMsgBox_show(ex.ToString, My.Resources.Warning, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try

@@ -208,22 +208,23 @@ Partial Public Class FolderConverter
             Case ".wdp" : Return WDPOut
             Case ".hdp" : Return HDPOut
             Case ".xpm" : Return XPMOut
+            Case ".raw" : Return RAWOut
 
                 'audio
             Case ".mp3" : Return AudioOut
             Case ".ac3" : Return AudioOut
                 'video
             Case ".avi" : Return VideoOut
-            ' These extensions sit under the video heading but return AudioOut. The array named on
-            ' each line decides the result, not the heading above it.
+            ' Most of these extensions sit under the video heading but return AudioOut. The array
+            ' named on each line decides the result, not the heading above it.
             Case ".aiff" : Return AudioOut
             Case ".m4a" : Return AudioOut
             Case ".ogg" : Return AudioOut
             Case ".mp2" : Return AudioOut
             Case ".au" : Return AudioOut
             Case ".aiff" : Return AudioOut
-            Case ".asf" : Return AudioOut
-            Case ".3g2" : Return AudioOut
+            Case ".asf" : Return VideoOut
+            Case ".3g2" : Return VideoOut
             Case ".wma" : Return AudioOut
             Case ".wav" : Return AudioOut
 

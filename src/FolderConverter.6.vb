@@ -122,12 +122,11 @@ Partial Public Class FolderConverter
         SourceFilePath = argument(0)
         DestinationFilePath = argument(1)
 
-        ' Errors are shown here and swallowed, so RunWorkerCompleted sees no Error for a failed
-        ' conversion.
+        ' Errors are raised again, so RunWorkerCompleted shows them on the form's thread.
         Try
             UnoConversion.OOOConvert(SourceFilePath, DestinationFilePath)
         Catch ex As Exception
-            dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert + ex.ToString(), My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Throw
         End Try
     End Sub
 
@@ -165,7 +164,8 @@ Partial Public Class FolderConverter
             pdftohtmlProcess.WaitForExit()
 
         Catch ex As Exception
-            dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert + ex.ToString(), My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            ' RunWorkerCompleted shows the error on the form's thread.
+            Throw
         End Try
 
     End Sub
@@ -186,8 +186,10 @@ Partial Public Class FolderConverter
             ' Loads the source into a Bitmap and writes it back through DevIL to the temp path.
             bitmap = DevIL.DevIL.LoadBitmap(argsConvertedFilePath)
             DevIL.DevIL.SaveBitmap(tempFilePath, bitmap)
+            bitmap.Dispose()
         Catch ex As Exception
-            dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert + ex.ToString(), My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            ' RunWorkerCompleted shows the error on the form's thread.
+            Throw
         End Try
     End Sub
 

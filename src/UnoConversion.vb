@@ -36,9 +36,12 @@ Partial Module UnoConversion
                 ' out.
                 props = SetSavePropsValue(IO.Path.GetExtension(filenameInput), IO.Path.GetExtension(filenameoutput))
                 ' storeToURL writes a copy; the loaded document stays open until dispose below.
-                CType(xComponent, unoidl.com.sun.star.frame.XStorable).storeToURL(PathConverter(filenameoutput), props)
-                ' Close the xComponent
-                xComponent.dispose()
+                Try
+                    CType(xComponent, unoidl.com.sun.star.frame.XStorable).storeToURL(PathConverter(filenameoutput), props)
+                Finally
+                    ' Close the xComponent, also when the store fails
+                    xComponent.dispose()
+                End Try
             Else
                 Return result
             End If

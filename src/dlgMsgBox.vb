@@ -37,18 +37,20 @@ Public Class dlgMsgBox
             imgMsgBox.BackgroundImage = My.Resources.dialog_warning
         ElseIf MessageBoxIcontype = MessageBoxIcon.Information Then
             imgMsgBox.BackgroundImage = My.Resources.dialog_information
-        ElseIf MessageBoxIcontype = MessageBoxIcon.Information Then
+        ElseIf MessageBoxIcontype = MessageBoxIcon.Question Then
             imgMsgBox.BackgroundImage = My.Resources.dialog_alert
         Else
             imgMsgBox.BackgroundImage = My.Resources.dialog_information
 
         End If
 
+        ' The form is not shown yet, so the button is made its active control, which gets the
+        ' focus when ShowDialog shows it.
         If defaultbtn = 1 Then
-            btnCancel.Focus()
+            Me.ActiveControl = btnCancel
 
         Else
-            btnOk.Focus()
+            Me.ActiveControl = btnOk
         End If
 
         ' ShowDialog blocks until the dialog closes. Callers read the outcome from this form's
@@ -77,7 +79,7 @@ Public Class dlgMsgBox
             imgMsgBox.BackgroundImage = My.Resources.dialog_warning
         ElseIf MessageBoxIcontype = MessageBoxIcon.Information Then
             imgMsgBox.BackgroundImage = My.Resources.dialog_information
-        ElseIf MessageBoxIcontype = MessageBoxIcon.Information Then
+        ElseIf MessageBoxIcontype = MessageBoxIcon.Question Then
             imgMsgBox.BackgroundImage = My.Resources.dialog_alert
         Else
             imgMsgBox.BackgroundImage = My.Resources.dialog_information

@@ -29,6 +29,9 @@ Public Class AudioVideoTests
             Dim said As List(Of String) = AnswerDialogs(DialogResult.OK,
                 Sub()
                     dialog.Show()
+                    ' Apply with an empty preset list, as for a format that has none, does nothing.
+                    dialog.listboxSubOptions.Items.Clear()
+                    dialog.btnApplyPresets.PerformClick()
                     dialog.btnOption_Click(dialog.btn3gp, EventArgs.Empty)
                     dialog.listboxSubOptions.SelectedItem = "3GP - H.263 176x144"
                     Assert.Equal({"qcif", "0", "Default", "15", "128k", "32k", "22050", "Mono"},
@@ -81,6 +84,18 @@ Public Class AudioVideoTests
             BullsHitConverter.My.Settings.wav = previous
             BullsHitConverter.My.Settings.Save()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Advanced_start_time_takes_an_empty_box_as_zero_and_carries_sixty_seconds()
+        Using dialog As New AVsettingsAdvanced
+            dialog.Show()
+            dialog.txtboxStartTimeHour.Text = ""
+            dialog.txtboxStartTimeMinute.Text = "0"
+            dialog.txtboxStartTimeSeconds.Text = "60"
+            GetType(AVsettingsAdvanced).GetMethod("textboxSecondsMinutesLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog, {dialog.txtboxStartTimeSeconds, EventArgs.Empty})
+            Assert.Equal({"", "1", "0"}, {dialog.txtboxStartTimeHour.Text, dialog.txtboxStartTimeMinute.Text, dialog.txtboxStartTimeSeconds.Text})
+        End Using
     End Sub
 
     ''' <summary>

@@ -97,6 +97,22 @@ Public Class CoreRulesTests
     End Sub
 
     <Fact>
+    Public Sub The_quit_question_opens_with_No_focused()
+        Dim focused As String = ""
+        Dim box As dlgMsgBox = BullsHitConverter.My.Forms.dlgMsgBox
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       If Not box.Visible Then Return
+                                       focused = If(box.btnCancel.Focused, "No", "Yes")
+                                       box.DialogResult = DialogResult.Cancel
+                                   End Sub
+            timer.Start()
+            box.DlgMsgBox_show(BullsHitConverter.My.Resources.AreyousureyouwantQuitApplication, BullsHitConverter.My.Resources.Quit, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, 1)
+        End Using
+        Assert.Equal("No", focused)
+    End Sub
+
+    <Fact>
     Public Sub After_a_conversion_the_chosen_action_runs()
         Dim settings As BullsHitConverter.My.MySettings = BullsHitConverter.My.Settings
         Dim after As Integer = settings.afterConversion

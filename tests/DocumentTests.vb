@@ -47,6 +47,14 @@ Public Class DocumentTests
     End Sub
 
     <Fact>
+    Public Sub The_open_dialogs_supported_and_document_filters_list_each_spreadsheet_pattern()
+        Dim filters() As String = StringExtensions.supportedFileList.Split("|"c)
+        For Each patterns As String In {filters(1), filters(3)}
+            Assert.Superset(New HashSet(Of String)({"*.xls", "*.csv", "*.tsv"}), New HashSet(Of String)(patterns.Split(";"c).Select(Function(pattern) pattern.Trim())))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SetSavePropsValue_takes_the_filter_of_the_output_within_the_inputs_family()
         Dim filter = Function(input As String, output As String) UnoConversion.SetSavePropsValue(input, output).Select(Function(p) p.Name & "=" & CStr(p.Value.Value)).ToArray()
         Assert.Equal({"FilterName=writer_pdf_Export"}, filter(".docx", ".PDF"))

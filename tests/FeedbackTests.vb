@@ -56,7 +56,7 @@ Public Class FeedbackTests
 
     <Fact>
     Public Sub A_filled_in_feedback_reaches_the_site_which_keeps_it_and_its_reply_is_shown()
-        Using form As Feedback = OpenFeedback("Ann Lee", "ann.lee@mail.example", "The PDF button does nothing.")
+        Using form As Feedback = OpenFeedback("Ann Lee", "ann.lee@mail.example", "The PDF button does nothing for A&B at 50% + 1 = #2.")
             form.radiobtnReportaProblem.Checked = True
             Dim said As List(Of String) = AnswerDialogs(DialogResult.OK,
                 Sub()
@@ -73,7 +73,7 @@ Public Class FeedbackTests
                     Loop
                 End Sub)
             Assert.Equal({"Thank you, Ann Lee, for your feedback on ""Report a problem"". We will answer you at ann.lee@mail.example."}, said)
-            Assert.Contains("name=Ann Lee" & vbTab & "mailid=ann.lee@mail.example" & vbTab & "subject=Report a problem" & vbTab & "description=The PDF button does nothing.", File.ReadAllText(SiteFile))
+            Assert.Contains("name=Ann Lee" & vbTab & "mailid=ann.lee@mail.example" & vbTab & "subject=Report a problem" & vbTab & "description=The PDF button does nothing for A&B at 50% + 1 = #2.", File.ReadAllText(SiteFile))
         End Using
     End Sub
 

@@ -56,6 +56,49 @@ Public Class ImageTests
         AssertSamePixels(picture, Path.Combine(folder, "picture.bmp"))
     End Sub
 
+    ''' <summary>
+    ''' A target DevIL cannot write (EXR) ends in its error alone: no after-conversion message,
+    ''' which is set to show.
+    ''' </summary>
+    <Fact>
+    Public Sub FileViewReportsAFailedConversionAsSuch()
+        Dim folder As String = NewFolder()
+        MakePng(Path.Combine(folder, "picture.png"))
+        StartModule.selectedFile = Path.Combine(folder, "picture.png")
+        Dim after As Integer = BullsHitConverter.My.Settings.afterConversion
+        BullsHitConverter.My.Settings.afterConversion = 1
+        Try
+            Using view As New FileConverter
+                Dim said = AnswerDialogs(DialogResult.OK, Sub()
+                                                              view.Show()
+                                                              view.btnExr.PerformClick()
+                                                              Do While view.BackgroundWorkerImage.IsBusy OrElse view.progressbarConversionStatus.Visible
+                                                                  Application.DoEvents()
+                                                              Loop
+                                                          End Sub)
+                Assert.StartsWith(BullsHitConverter.My.Resources.Couldnotconvert, said.Single())
+            End Using
+        Finally
+            StartModule.selectedFile = ""
+            BullsHitConverter.My.Settings.afterConversion = after
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FolderViewOffersImageTargetsForRawFiles()
+        Dim folder As String = NewFolder()
+        File.WriteAllBytes(Path.Combine(folder, "dump.raw"), New Byte(15) {})
+        StartModule.selectedFolder = folder
+        Try
+            Using view As New FolderConverter
+                Assert.Empty(AnswerDialogs(DialogResult.OK, AddressOf view.Show))
+                Assert.Contains(view.btnPng, view.flowpanelFldrConversions.Controls.Cast(Of Control)())
+            End Using
+        Finally
+            StartModule.selectedFolder = ""
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FolderViewConvertsEveryPngAndRenamesAnExistingTarget()
         Dim folder As String = NewFolder()
