@@ -117,7 +117,7 @@ Partial Public Class FolderConverter
 
         Dim SourceFilePath, DestinationFilePath As String
         ' e.Argument must be an Object array with the source path at index 0 and the destination
-        ' at index 1. A wrong shape throws before the Try, so the dialog below does not report it.
+        ' at index 1.
         Dim argument As Object() = e.Argument
         SourceFilePath = argument(0)
         DestinationFilePath = argument(1)

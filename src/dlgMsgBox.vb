@@ -9,7 +9,7 @@ Public Class dlgMsgBox
     End Sub
 
     ''' <summary>
-    ''' A defaultbtn of 1 focuses Cancel; any other value focuses OK. The buttons and icon arguments
+    ''' A defaultbtn of 1 focuses Cancel where it is shown; any other value focuses OK. The buttons and icon arguments
     ''' are typed Object, so the enum comparisons below are late bound.
     ''' </summary>
     Public Sub DlgMsgBox_show(content As String, title As String, msgboxButtons As Object, MessageBoxIcontype As Object, defaultbtn As Object)
@@ -45,8 +45,8 @@ Public Class dlgMsgBox
         End If
 
         ' The form is not shown yet, so the button is made its active control, which gets the
-        ' focus when ShowDialog shows it.
-        If defaultbtn = 1 Then
+        ' focus when ShowDialog shows it. With OK alone, Cancel is hidden and OK stays the default.
+        If defaultbtn = 1 And msgboxButtons <> MessageBoxButtons.OK Then
             Me.ActiveControl = btnCancel
 
         Else
@@ -225,6 +225,7 @@ Public Class dlgMsgBox
         btnOk.Text = My.Resources.Ok
         btnCancel.Text = My.Resources.Cancel
         btnCancel.Show()
+        Me.ActiveControl = btnOk
     End Sub
 
 End Class
