@@ -28,6 +28,7 @@ Public Class ImageTests
     End Sub
 
     Private Shared Function NewFolder() As String
+        BullsHitConverter.My.Settings.afterConversion = 0
         Dim folder As String = Path.Combine(Path.GetTempPath(), "imagetests-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Return folder
