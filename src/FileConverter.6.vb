@@ -159,6 +159,9 @@ Partial Public Class FileConverter
         Dim pxr As Button() = {btnPng, btnJpg, btnBmp, btnExr, btnRaw, btnh, btnHdr,
             btnPcx, btnPsd, btnTga, btnTiff, btnJp2, btnBw, btnDds, btnPbm, btnPgm,
             btnPnm, btnSgi, btnRgb, btnRgba, btnVtf}
+        Dim raw As Button() = {btnPng, btnJpg, btnBmp, btnExr, btnh, btnHdr,
+            btnPcx, btnPsd, btnTga, btnTiff, btnJp2, btnBw, btnDds, btnPbm, btnPgm,
+            btnPnm, btnSgi, btnRgb, btnRgba, btnVtf}
         Dim rgb As Button() = {btnPng, btnJpg, btnBmp, btnExr, btnRaw, btnh, btnHdr,
             btnPcx, btnPsd, btnTga, btnTiff, btnJp2, btnBw, btnDds, btnPbm, btnPgm,
             btnPnm, btnSgi, btnRgb, btnRgba, btnVtf}
@@ -366,6 +369,8 @@ Partial Public Class FileConverter
                 Return hdp
             Case ".xpm"
                 Return xpm
+            Case ".raw"
+                Return raw
             ' Audio and video extensions map onto the two shared arrays, not onto lists of their
             ' own. Moving an extension from audio to video changes its offer from 9 buttons to 32.
             Case ".mp3"

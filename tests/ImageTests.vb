@@ -86,16 +86,22 @@ Public Class ImageTests
     End Sub
 
     <Fact>
-    Public Sub FolderViewOffersImageTargetsForRawFiles()
+    Public Sub FileAndFolderViewsOfferImageTargetsForRawFiles()
         Dim folder As String = NewFolder()
         File.WriteAllBytes(Path.Combine(folder, "dump.raw"), New Byte(15) {})
+        StartModule.selectedFile = Path.Combine(folder, "dump.raw")
         StartModule.selectedFolder = folder
         Try
+            Using view As New FileConverter
+                Assert.Empty(AnswerDialogs(DialogResult.OK, AddressOf view.Show))
+                Assert.Contains(view.btnPng, view.flowpanelFileConversions.Controls.Cast(Of Control)())
+            End Using
             Using view As New FolderConverter
                 Assert.Empty(AnswerDialogs(DialogResult.OK, AddressOf view.Show))
                 Assert.Contains(view.btnPng, view.flowpanelFldrConversions.Controls.Cast(Of Control)())
             End Using
         Finally
+            StartModule.selectedFile = ""
             StartModule.selectedFolder = ""
         End Try
     End Sub
