@@ -66,7 +66,6 @@ Public Class ImageTests
         Dim folder As String = NewFolder()
         MakePng(Path.Combine(folder, "picture.png"))
         StartModule.selectedFile = Path.Combine(folder, "picture.png")
-        Dim after As Integer = BullsHitConverter.My.Settings.afterConversion
         BullsHitConverter.My.Settings.afterConversion = 1
         Try
             Using view As New FileConverter
@@ -81,7 +80,7 @@ Public Class ImageTests
             End Using
         Finally
             StartModule.selectedFile = ""
-            BullsHitConverter.My.Settings.afterConversion = after
+            BullsHitConverter.My.Settings.afterConversion = 0
         End Try
     End Sub
 
