@@ -244,6 +244,9 @@ Public Class Converter
         usersec.Visible = True
         usersec.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         usersec.Dock = Windows.Forms.DockStyle.Fill
+        For Each previous As UserSettings In Me.panelDisplay.Controls.OfType(Of UserSettings)().ToList()
+            previous.Dispose()
+        Next
         Me.panelDisplay.Controls.Clear()
         Me.panelDisplay.Controls.Add(usersec)
     End Sub

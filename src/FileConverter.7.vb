@@ -95,8 +95,10 @@ Partial Public Class FileConverter
                 btnInputBrowse.Enabled = False   'disable input and output browse
                 updateProgressStatus(30, My.Resources.Converting)
                 ConvertDocument(bttn.Text.ToLower)
-                updateProgressStatus(100, My.Resources.ConvertedSuccessfully)
-                processAfterConversion()
+                If Not conversionFailed Then
+                    updateProgressStatus(100, My.Resources.ConvertedSuccessfully)
+                    processAfterConversion()
+                End If
             End If
             closeProgressStatus()
         Catch ex As Exception
@@ -109,6 +111,7 @@ Partial Public Class FileConverter
         Dim strFromFile As String = textboxSourcePath.Text
         Dim strFromFiletype As String = System.IO.Path.GetExtension(textboxSourcePath.Text)
         Dim strtempToFile As String = textboxDestinationPath.Text + "." + ToFileType
+        conversionFailed = True
 
         Try
             ' The comparison is case-sensitive, so only a lowercase ".pdf" extension takes the
@@ -182,6 +185,7 @@ Partial Public Class FileConverter
                 End While   'keep checking for  conversion completion status
             End If
 
+            If conversionFailed Then Exit Sub
             updateProgressStatus(80, My.Resources.ConvertedSuccessfully)
             If My.Settings.OpenConvertedFile Then
                 updateProgressStatus(90, My.Resources.Openingconvertedfile)
@@ -204,7 +208,7 @@ Partial Public Class FileConverter
     ''' the two apart.
     ''' </summary>
     Public Function pdfToHtml(ByVal FromFile As String, ByVal ToFile As String)
-        Dim tempFile As String = IO.Path.GetTempFileName()
+        Dim tempFile As String
         Dim sToFile As String
         Try
             pdftohtmlProcess = New Process

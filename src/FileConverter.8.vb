@@ -196,6 +196,7 @@ Partial Public Class FileConverter
    ''' after-conversion action runs.
    ''' </summary>
    Private Sub BackgroundWorkerDocumentConversion_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerDocumentConversion.RunWorkerCompleted, BackgroundWorkerPdftoHtml.RunWorkerCompleted
+      conversionFailed = e.Cancelled OrElse e.Error IsNot Nothing
       Try
          If e.Cancelled = True Then
             dlgMsgBox.DlgMsgBox_show(My.Resources.Conversionprocesscancelled, My.Resources.Warning, MessageBoxButtons.OK, MessageBoxIcon.Warning)

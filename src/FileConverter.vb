@@ -15,6 +15,11 @@ Partial Public Class FileConverter
     ''' </summary>
     Dim frmAVSettings As New AVSettings
     Public tmpHtmlFile As String = ""
+    ''' <summary>
+    ''' True from the start of a document conversion until its worker ends with no error and no
+    ''' cancel, so a failed conversion is not reported as converted.
+    ''' </summary>
+    Dim conversionFailed As Boolean
 
     ''' <summary>
     ''' This starts as a new button that is not placed on the form, so it is never Nothing before a

@@ -47,7 +47,7 @@ Partial Public Class FolderConverter
 
     End Sub
 
-    Private Sub ButtonMouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSwfAV.MouseEnter, btnMkv.MouseEnter, btnRm.MouseEnter, btnFlac.MouseEnter, btnWav.MouseEnter, btnMp2.MouseEnter, btnAac.MouseEnter, btnNokia.MouseEnter, btnMobile.MouseEnter, _
+    Private Sub ButtonMouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSwfAV.MouseEnter, btnMkv.MouseEnter, btnRm.MouseEnter, btnVob.MouseEnter, btnFlac.MouseEnter, btnWav.MouseEnter, btnMp2.MouseEnter, btnAac.MouseEnter, btnNokia.MouseEnter, btnMobile.MouseEnter, _
                                                                                                 btnBravia.MouseEnter, btnRockbox.MouseEnter, btnZen.MouseEnter, btnPs3.MouseEnter, btnPsp.MouseEnter, btnPalm.MouseEnter, btnLg.MouseEnter, btnVcd.MouseEnter, btnipod.MouseEnter, btnBlackberry.MouseEnter, _
                                                                                                 btnDvd.MouseEnter, btnAndroid.MouseEnter, btnDv.MouseEnter, btnQuickTime.MouseEnter, btnOgg.MouseEnter, btn3gp.MouseEnter, btnMp4.MouseEnter, btnWmv.MouseEnter, btnWma.MouseEnter, btnFlv.MouseEnter, _
                                                                                                 btnMpg.MouseEnter, btnMp3.MouseEnter, btnAvi.MouseEnter, btnVtf.MouseEnter, btnRgba.MouseEnter, btnRgb.MouseEnter, btnBw.MouseEnter, btnSgi.MouseEnter, btnPnm.MouseEnter, btnPgm.MouseEnter, btnJp2.MouseEnter, btnHdr.MouseEnter, btnDds.MouseEnter, btnTga.MouseEnter, _
