@@ -111,7 +111,7 @@ Partial Public Class FileConverter
         Dim strFromFile As String = textboxSourcePath.Text
         Dim strFromFiletype As String = System.IO.Path.GetExtension(textboxSourcePath.Text)
         Dim strtempToFile As String = textboxDestinationPath.Text + "." + ToFileType
-        conversionFailed = True
+        conversionFailed = False
 
         Try
             ' The comparison is case-sensitive, so only a lowercase ".pdf" extension takes the
@@ -119,6 +119,7 @@ Partial Public Class FileConverter
             If strFromFiletype = ".pdf" Then  'pdf to html is different
                 If Not IO.File.Exists(pdftohtmlPath) Then
                     dlgMsgBox.DlgMsgBox_show(My.Resources.Couldnotconvert + My.Resources.SetupfilesMissing, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    conversionFailed = True
                     Exit Sub
                 End If
                 ' The panel and input browse are disabled before any worker starts. A click
@@ -157,6 +158,7 @@ Partial Public Class FileConverter
                         End While   'keep checking for  conversion completion status
                     Else   'could not convert the file from pdf to html
                         dlgMsgBox.DlgMsgBox_show(My.Resources.ErrorinConversion, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        conversionFailed = True
                         Exit Sub
                     End If
 
@@ -192,6 +194,7 @@ Partial Public Class FileConverter
                 openConvertedFile(strtempToFile)
             End If
         Catch ex As Exception
+            conversionFailed = True
             dlgMsgBox.DlgMsgBox_show(My.Resources.ErrorinConversion + ex.ToString, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             flowpanelFileConversions.Enabled = True
             btnInputBrowse.Enabled = True

@@ -148,7 +148,7 @@ Partial Public Class FileConverter
 
       ' Exceptions are raised again, so RunWorkerCompleted shows them on the form's thread.
       Try
-         UnoConversion.OOOConvert(FileConversionType, filepathinput)
+         If UnoConversion.OOOConvert(FileConversionType, filepathinput) <> "True" Then conversionFailed = True
       Catch ex As Exception
          Throw
       End Try
@@ -196,7 +196,7 @@ Partial Public Class FileConverter
    ''' after-conversion action runs.
    ''' </summary>
    Private Sub BackgroundWorkerDocumentConversion_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerDocumentConversion.RunWorkerCompleted, BackgroundWorkerPdftoHtml.RunWorkerCompleted
-      conversionFailed = e.Cancelled OrElse e.Error IsNot Nothing
+      If e.Cancelled OrElse e.Error IsNot Nothing Then conversionFailed = True
       Try
          If e.Cancelled = True Then
             dlgMsgBox.DlgMsgBox_show(My.Resources.Conversionprocesscancelled, My.Resources.Warning, MessageBoxButtons.OK, MessageBoxIcon.Warning)

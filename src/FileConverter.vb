@@ -16,8 +16,7 @@ Partial Public Class FileConverter
     Dim frmAVSettings As New AVSettings
     Public tmpHtmlFile As String = ""
     ''' <summary>
-    ''' True from the start of a document conversion until its worker ends with no error and no
-    ''' cancel, so a failed conversion is not reported as converted.
+    ''' Set by each failure of a document conversion, so that it is not reported as converted.
     ''' </summary>
     Dim conversionFailed As Boolean
 
