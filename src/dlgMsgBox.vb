@@ -9,8 +9,8 @@ Public Class dlgMsgBox
     End Sub
 
     ''' <summary>
-    ''' A defaultbtn of 1 focuses Cancel where it is shown; any other value focuses OK. The buttons and icon arguments
-    ''' are typed Object, so the enum comparisons below are late bound.
+    ''' A defaultbtn of 1 focuses Cancel where it is shown; any other value focuses OK. The buttons
+    ''' and icon arguments are typed Object, so the enum comparisons below are late bound.
     ''' </summary>
     Public Sub DlgMsgBox_show(content As String, title As String, msgboxButtons As Object, MessageBoxIcontype As Object, defaultbtn As Object)
 
