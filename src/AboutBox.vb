@@ -31,7 +31,7 @@ Public NotInheritable Class AboutBox
             ' Only the first three tokens are shown. A serial that yields fewer than three throws
             ' IndexOutOfRangeException, which the Catch below reports.
             Dim SplitSerialTokens() As String = Chunk(MySerialManager.GetSerial()(0), 4)
-            lblSerialNumberValue.Text = SplitSerialTokens(0).ToString & " - " & SplitSerialTokens(1).ToString & " - " & SplitSerialTokens(2).ToString
+            lblSerialNumberValue.Text = SplitSerialTokens(0) & " - " & SplitSerialTokens(1) & " - " & SplitSerialTokens(2)
             lblVersionValue.Text = VersionNo & " " & My.Resources.Buildid & " " & Buildid
 
             lblSerialNo.Text = Activation.lblSerialNumber.Text
