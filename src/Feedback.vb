@@ -41,8 +41,8 @@ Public Class Feedback
 
             ' An empty reply gets the same connectivity error as an exception, so only a non-empty
             ' body counts as success.
-            If strBuf.ToString <> "" Then
-                dlgMsgBox.DlgMsgBox_show(strBuf.ToString, My.Resources.FeedbackResult & "-" & My.Resources.Success, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If strBuf <> "" Then
+                dlgMsgBox.DlgMsgBox_show(strBuf, My.Resources.FeedbackResult & "-" & My.Resources.Success, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 dlgMsgBox.DlgMsgBox_show(My.Resources.UnabletoConnectCheckyourNetworkconnectivity, My.Resources.FeedbackResult & " " & My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, DialogResult.OK)
             End If
@@ -60,11 +60,11 @@ Public Class Feedback
 
         Dim threadForSendData As New Threading.Thread(AddressOf SendData)
         FileOperations.highlightButton(btnSend)
-        Dim strName As String = txtboxName.Text.ToString()
-        Dim strMailid As String = txtboxMailid.Text.ToString()
-        Dim strSubject As String = radiobtnOptionSelected.Text.ToString()
+        Dim strName As String = txtboxName.Text
+        Dim strMailid As String = txtboxMailid.Text
+        Dim strSubject As String = radiobtnOptionSelected.Text
 
-        Dim strFeedBackContent As String = txtboxFeedBackDescription.Text.ToString()
+        Dim strFeedBackContent As String = txtboxFeedBackDescription.Text
         Dim strActsn As String = My.Settings.convertact
         Dim com As SecurityManager = New SecurityManager
         Dim securityKeyval As Object = com.GetSerial()
@@ -72,7 +72,7 @@ Public Class Feedback
         Dim Serialkey As String = securityKeyval(0)
         ' The pattern is anchored at both ends with \A and \Z and ignores case, so the whole text
         ' must be one address.
-        Dim validateEmail As Boolean = System.Text.RegularExpressions.Regex.IsMatch(strMailid.ToString, _
+        Dim validateEmail As Boolean = System.Text.RegularExpressions.Regex.IsMatch(strMailid, _
                                                                 "\A(?:[a-z0-9!#$%&'*+/=?^_`{|}~-]+(?:\.[a-z0-9!#$%&'*+/=?^_`{|}~-]+)*@(?:[a-z0-9](?:[a-z0-9-]*[a-z0-9])?\.)+[a-z0-9](?:[a-z0-9-]*[a-z0-9])?)\Z", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
 
         ' Checks run in this order: name, e-mail length, e-mail pattern, description. The first
@@ -98,7 +98,7 @@ Public Class Feedback
         ' In Visual Basic an empty string equals Nothing, so the blank Text of the placeholder
         ' RadioButton falls back to the General Feedback caption.
         If strSubject = Nothing Then
-            strSubject = radiobtnGeneralFeedback.Text.ToString
+            strSubject = radiobtnGeneralFeedback.Text
         End If
         ' Each value is URL-encoded, so "&", "+", "%", "=" and "#" reach the site as typed.
         Dim urlParameter As String = "lang=" & StartModule.langCurrently & "&name=" & Uri.EscapeDataString(strName) & "&mailid=" & Uri.EscapeDataString(strMailid) & "&subject=" & Uri.EscapeDataString(strSubject) & "&description=" & Uri.EscapeDataString(strFeedBackContent) & "&version=" & StringExtensions.VersionNo & StringExtensions.Buildid & "&sn=" & Serialkey & "&ak=" & strActsn
