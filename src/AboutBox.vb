@@ -166,7 +166,7 @@ Public NotInheritable Class AboutBox
     Public Shared Sub SendMail(ByVal strFrom As MailAddress, ByVal strTo As MailAddress, ByVal strCC As MailAddress, ByVal strSubject As String, ByVal strBody As String, ByVal strAttachments As String, ByVal strSMTPServer As String)
         Dim _mail As MailMessage
         Dim attach() As String
-        Dim aa As String
+        Dim attachmentPath As String
         Try
             _mail = New MailMessage()
 
@@ -180,8 +180,8 @@ Public NotInheritable Class AboutBox
                 ' an empty path, and a Nothing argument fails at Equals; both land in the Catch.
                 If Not strAttachments.Equals(String.Empty) Then
                     attach = strAttachments.Split(";")
-                    For Each aa In attach
-                        .Attachments.Add(New Attachment(aa.Trim))
+                    For Each attachmentPath In attach
+                        .Attachments.Add(New Attachment(attachmentPath.Trim))
                     Next
                 End If
 
