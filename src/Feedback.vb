@@ -65,9 +65,9 @@ Public Class Feedback
         Dim strSubject As String = radiobtnOptionSelected.Text
 
         Dim strFeedBackContent As String = txtboxFeedBackDescription.Text
-        Dim strActsn As String = My.Settings.convertact
-        Dim com As SecurityManager = New SecurityManager
-        Dim securityKeyval As Object = com.GetSerial()
+        Dim strActivationKey As String = My.Settings.convertact
+        Dim secManager As SecurityManager = New SecurityManager
+        Dim securityKeyval As Object = secManager.GetSerial()
         ' The first element returned by GetSerial is sent as the serial key.
         Dim Serialkey As String = securityKeyval(0)
         ' The pattern is anchored at both ends with \A and \Z and ignores case, so the whole text
@@ -101,7 +101,7 @@ Public Class Feedback
             strSubject = radiobtnGeneralFeedback.Text
         End If
         ' Each value is URL-encoded, so "&", "+", "%", "=" and "#" reach the site as typed.
-        Dim urlParameter As String = "lang=" & StartModule.langCurrently & "&name=" & Uri.EscapeDataString(strName) & "&mailid=" & Uri.EscapeDataString(strMailid) & "&subject=" & Uri.EscapeDataString(strSubject) & "&description=" & Uri.EscapeDataString(strFeedBackContent) & "&version=" & StringExtensions.VersionNo & StringExtensions.Buildid & "&sn=" & Serialkey & "&ak=" & strActsn
+        Dim urlParameter As String = "lang=" & StartModule.langCurrently & "&name=" & Uri.EscapeDataString(strName) & "&mailid=" & Uri.EscapeDataString(strMailid) & "&subject=" & Uri.EscapeDataString(strSubject) & "&description=" & Uri.EscapeDataString(strFeedBackContent) & "&version=" & StringExtensions.VersionNo & StringExtensions.Buildid & "&sn=" & Serialkey & "&ak=" & strActivationKey
 
         ' The background thread reads this field, so it must be assigned before the thread is
         ' started below.
@@ -119,16 +119,16 @@ Public Class Feedback
     Private Sub TextBoxFeedBackDescription_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtboxFeedBackDescription.TextChanged
         ' Example: 230 characters typed leaves 20, shown in red; 200 typed leaves 50, shown in
         ' orange; 100 typed leaves 150, shown in black.
-        Dim currentlength As Integer = 250 - txtboxFeedBackDescription.TextLength
-        If currentlength < 25 Then
+        Dim remainingChars As Integer = 250 - txtboxFeedBackDescription.TextLength
+        If remainingChars < 25 Then
             lblDescMaxLength.ForeColor = Color.Red
-        ElseIf currentlength < 75 Then
+        ElseIf remainingChars < 75 Then
             lblDescMaxLength.ForeColor = Color.Orange
         Else
             lblDescMaxLength.ForeColor = Color.Black
 
         End If
-        lblDescMaxLength.Text = "(" & currentlength.ToString & " " & My.Resources.Charactersleft & ")"
+        lblDescMaxLength.Text = "(" & remainingChars.ToString & " " & My.Resources.Charactersleft & ")"
     End Sub
 
     Private Sub SetTheme()
