@@ -220,7 +220,7 @@ Public Class dlgMsgBox
     ''' Handles FormClosing, so the reset also runs when the dialog is closed by the title bar
     ''' button or Escape.
     ''' </summary>
-    Private Sub formClose_Click(sender As Object, e As System.EventArgs) Handles Me.FormClosing
+    Private Sub dlgMsgBox_FormClosing(sender As Object, e As System.EventArgs) Handles Me.FormClosing
 
         btnOk.Text = My.Resources.Ok
         btnCancel.Text = My.Resources.Cancel
