@@ -74,7 +74,7 @@ Public Class Converter
         CType(sender, GlassButton).Font = New Font(CType(sender, GlassButton).Font, FontStyle.Underline)
     End Sub
 
-    Private Sub LabelMouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFile.MouseLeave, btnFolder.MouseLeave, btnFeedback.MouseLeave, btnAboutus.MouseLeave, btnBuynow.MouseLeave, btnHelp.MouseLeave, btnQuit.MouseLeave, btnUserSettings.MouseLeave
+    Private Sub ButtonMouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFile.MouseLeave, btnFolder.MouseLeave, btnFeedback.MouseLeave, btnAboutus.MouseLeave, btnBuynow.MouseLeave, btnHelp.MouseLeave, btnQuit.MouseLeave, btnUserSettings.MouseLeave
         ' White stays White, and anything else, including the DarkBlue set on hover, goes back to
         ' Black.
         If CType(sender, GlassButton).ForeColor = Color.White Then
@@ -238,17 +238,17 @@ Public Class Converter
         btnHighlight(btnUserSettings)
         ' A new UserSettings is built on each click, so values left unsaved in a previous one do
         ' not carry over.
-        Dim usersec As New UserSettings
+        Dim frmUserSettings As New UserSettings
 
-        usersec.TopLevel = False
-        usersec.Visible = True
-        usersec.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-        usersec.Dock = Windows.Forms.DockStyle.Fill
+        frmUserSettings.TopLevel = False
+        frmUserSettings.Visible = True
+        frmUserSettings.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+        frmUserSettings.Dock = Windows.Forms.DockStyle.Fill
         For Each previous As UserSettings In Me.panelDisplay.Controls.OfType(Of UserSettings)().ToList()
             previous.Dispose()
         Next
         Me.panelDisplay.Controls.Clear()
-        Me.panelDisplay.Controls.Add(usersec)
+        Me.panelDisplay.Controls.Add(frmUserSettings)
     End Sub
 
 #End Region
