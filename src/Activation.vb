@@ -449,7 +449,7 @@ Public Class Activation
     ''' Every close of this form asks for confirmation and is cancelled unless the dialog returns
     ''' OK.
     ''' </summary>
-    Private Sub ConverterForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub ActivationForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
 
         Call dlgMsgBox.DlgMsgBox_show(My.Resources.AreyousureyouwantQuitApplication, My.Resources.Quit, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, 1)
