@@ -253,7 +253,7 @@ Public Class Converter
 
 #End Region
 
-#Region "BUTTON HIGLIGHT AND DEHIGHLIGHT FUNCTIONS"
+#Region "BUTTON HIGHLIGHT AND DEHIGHLIGHT FUNCTIONS"
     ''' <summary>
     ''' Function to highlight the selected button
     ''' </summary>
