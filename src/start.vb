@@ -8,7 +8,7 @@ Public Module StartModule
     ''' <summary>
     ''' The thread object is created when the module initializes, before Main runs.
     ''' </summary>
-    Public t As New System.Threading.Thread(AddressOf UnoConversion.OOoConnect)
+    Public unoConnectThread As New System.Threading.Thread(AddressOf UnoConversion.OOoConnect)
     Public themeChanged As String = My.Settings.Theme
     <STAThread()> _
     Public Sub Main(ByVal args As String())
@@ -17,9 +17,9 @@ Public Module StartModule
         Application.EnableVisualStyles()
         Application.DoEvents()
         ' The UNO connection is started on its own thread before the language and licence checks
-        ' so it runs while they happen. A Thread can be started only once, so t must not be
-        ' started again elsewhere.
-        t.Start()
+        ' so it runs while they happen. A Thread can be started only once, so unoConnectThread
+        ' must not be started again elsewhere.
+        unoConnectThread.Start()
         If Not args Is Nothing And Not args.Length = 0 Then
 
             ' "-d" selects a folder and "-f" a single file, with the path as the second argument,
