@@ -25,10 +25,10 @@ Public Module StartModule
             ' "-d" selects a folder and "-f" a single file, with the path as the second argument,
             ' which must be present when either flag is given. Any other first argument is
             ' ignored.
-            If args(0).ToString = "-d" Then
-                selectedFolder = args(1).ToString
-            ElseIf args(0).ToString = "-f" Then
-                selectedFile = args(1).ToString
+            If args(0) = "-d" Then
+                selectedFolder = args(1)
+            ElseIf args(0) = "-f" Then
+                selectedFile = args(1)
             End If
 
         End If
@@ -412,7 +412,7 @@ Module StringExtensions
 
             ' The result always has two elements. A missing separator gives two empty strings. The
             ' skip of one character after the separator assumes a single-character separator.
-            Dim postionOfSeparateChar As Integer = stringIn.ToString.IndexOf(seperator)
+            Dim postionOfSeparateChar As Integer = stringIn.IndexOf(seperator)
 
             Dim stringCollection As New List(Of String)
 
