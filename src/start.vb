@@ -497,7 +497,7 @@ Module StringExtensions
         Try
             Dim fromCharPosition As Integer
             Dim toPosition As Integer
-            Dim SecondPosition As Integer
+            Dim commaPosition As Integer
             ' get the current chartposition from the stringin, add the length of the fromchar and assign it to from charposition
             fromCharPosition = stringIn.IndexOf(fromChar) + fromChar.Length
 
@@ -510,10 +510,10 @@ Module StringExtensions
             ' no comma, Substring(0, -1) throws and the input is returned unchanged.
             If fromCharPosition = fromChar.Length - 1 Then
                 ' Get the position of the first comma
-                SecondPosition = restofString.IndexOf(",")
+                commaPosition = restofString.IndexOf(",")
                 ' Concatinate   -vf eq = "-vf eq 
-                part1 = restofString.Substring(0, SecondPosition)
-                part2 = restofString.Substring(SecondPosition)
+                part1 = restofString.Substring(0, commaPosition)
+                part2 = restofString.Substring(commaPosition)
                 restofString = part1 & " " & fromChar & newString
 
                 stringIn = restofString & part2
