@@ -100,8 +100,8 @@ Partial Module UnoConversion
         End Try
     End Function
     Public Function GetUserEnvironmentVarRegKey()
-        Dim ssss As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Environment", "UNO_PATH", Nothing)
-        Return ssss
+        Dim unoPath As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Environment", "UNO_PATH", Nothing)
+        Return unoPath
     End Function
 
     ''' <summary>
