@@ -84,20 +84,16 @@ Module FileOperations
 			' Example: 1,500,000 bytes is at least 1024 * 1023 and below 1024 * 1024 * 1023, so it
 			' shows as "1.43 MB".
 			If filesize < 1024 Then
-				GetSize = String.Format("{0:N0} bytes", filesize)
-				Return GetSize
+				Return String.Format("{0:N0} bytes", filesize)
 			End If
 			' The limit is 1023 KB, not 1024, so 1,047,552 bytes already shows as "1.00 MB".
 			If filesize < 1024 * 1023 Then
-				GetSize = String.Format("{0:N2} KB", filesize / 1024)
-				Return GetSize
+				Return String.Format("{0:N2} KB", filesize / 1024)
 			End If
 			If filesize < 1024 * 1024 * 1023 Then
-				GetSize = String.Format("{0:N2} MB", filesize / 1048576)
-				Return GetSize
+				Return String.Format("{0:N2} MB", filesize / 1048576)
 			End If
-			GetSize = String.Format("{0:N2} GB", filesize / 1073741824)
-			Return GetSize
+			Return String.Format("{0:N2} GB", filesize / 1073741824)
 		Catch ex As Exception
 			dlgMsgBox.DlgMsgBox_show(ex.ToString)
 			' On failure the raw value is returned, converted to a string.
