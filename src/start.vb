@@ -94,7 +94,7 @@ Public Module StartModule
             ' application.
             converterMainForm.ShowDialog()
         ElseIf chkAlreadyInstalledOver() Then
-            'Minor:for registry checking
+            'for registry checking
             ' if the product was installed over an expired trial, it will update the trial activation screen. 
             activationForm.btnStartTrial.Hide()
             activationForm.btnRunTrial.Hide()
