@@ -105,7 +105,7 @@ Public Module StartModule
             ' product key does not exits
 
             'asigning dtestart date value to today date
-            ' converting days to 14 to restrict the updxTrialate to update the trial activation screen.
+            ' converting days to 14 to restrict the update of the trial activation screen.
             If CInt(activationForm.TrialDateLeft()) > 14 Then
                 ' The start date is reset to today and also copied to the form, because the form's
                 ' field was loaded from settings before this point.
