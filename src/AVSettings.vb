@@ -866,7 +866,7 @@ Public Class AVSettings
             Dim stdError As System.IO.StreamReader = myProcess.StandardError
             Dim stdErrorString As String = stdError.ReadToEnd()
             If stdErrorString.Contains("Duration:") Then
-                durationString = calculateDurationInSeconds(StringExtensions.SubStringBetween(stdErrorString.ToString.NoWhiteSpace, "Duration:", ","))
+                durationString = calculateDurationInSeconds(StringExtensions.SubStringBetween(stdErrorString.NoWhiteSpace, "Duration:", ","))
             End If
             Return durationString
 
