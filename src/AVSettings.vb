@@ -313,7 +313,7 @@ Public Class AVSettings
         Dim xmlDoc As New Xml.XmlDocument()
         Dim xmlNode As Xml.XmlNode
         Dim xmlNodeList As Xml.XmlNodeList
-        Dim btnLabel, parameterLabel, xmlPresetsNode As Object
+        Dim btnLabel, xmlPresetsNode As Object
         Try
             xmlDoc.Load(presetsXmlLocation)
             xmlNodeList = xmlDoc.SelectNodes("/Presets")
@@ -323,8 +323,7 @@ Public Class AVSettings
                     If btnLabel = subOption Then
                         ' Duplicate labels after the first are never read.
                         paramValue = xmlPresetsNode.ChildNodes.Item(1).InnerText + "," + xmlPresetsNode.ChildNodes.Item(2).InnerText
-                        parameterLabel = paramValue
-                        Return parameterLabel
+                        Return paramValue
                     End If
                 Next
             Next
@@ -509,8 +508,7 @@ Public Class AVSettings
         Dim height As String = numericupdownHeight.Value.ToString
         ' For example, spinners at 640 and 480 give "640x480". Both at zero give "0x0", which is
         ' treated as "keep the preset size".
-        Dim size As String = width + "x" + height
-        structConversionParameters.size = size
+        structConversionParameters.size = width + "x" + height
         structConversionParameters.samplerate = comboboxSampleRate.SelectedItem
         structConversionParameters.framerate = comboboxFrameRate.SelectedItem
         structConversionParameters.videobitrate = comboboxVideoBitrate.SelectedItem
@@ -568,7 +566,6 @@ Public Class AVSettings
     ''' matches, the file is saved unchanged.
     ''' </summary>
     Private Sub writeToPresetsXML(ByVal presetLabel, ByVal paramsToBeReplaced)
-        Dim resultParamValue As String = ""
         Dim xmlDoc As New Xml.XmlDocument()
         Dim xmlNode As Xml.XmlNode
         Dim xmlNodeList As Xml.XmlNodeList
@@ -863,8 +860,7 @@ Public Class AVSettings
                 .RedirectStandardError = True
             End With
             myProcess.Start()
-            Dim stdError As System.IO.StreamReader = myProcess.StandardError
-            Dim stdErrorString As String = stdError.ReadToEnd()
+            Dim stdErrorString As String = myProcess.StandardError.ReadToEnd()
             If stdErrorString.Contains("Duration:") Then
                 durationString = calculateDurationInSeconds(StringExtensions.SubStringBetween(stdErrorString.NoWhiteSpace, "Duration:", ","))
             End If
