@@ -313,14 +313,14 @@ Public Class AVSettings
         Dim xmlDoc As New Xml.XmlDocument()
         Dim xmlNode As Xml.XmlNode
         Dim xmlNodeList As Xml.XmlNodeList
-        Dim btnLabel, xmlPresetsNode As Object
+        Dim presetLabel, xmlPresetsNode As Object
         Try
             xmlDoc.Load(presetsXmlLocation)
             xmlNodeList = xmlDoc.SelectNodes("/Presets")
             For Each xmlNode In xmlNodeList
                 For Each xmlPresetsNode In xmlNode
-                    btnLabel = xmlPresetsNode.ChildNodes.Item(0).InnerText
-                    If btnLabel = subOption Then
+                    presetLabel = xmlPresetsNode.ChildNodes.Item(0).InnerText
+                    If presetLabel = subOption Then
                         ' Duplicate labels after the first are never read.
                         paramValue = xmlPresetsNode.ChildNodes.Item(1).InnerText + "," + xmlPresetsNode.ChildNodes.Item(2).InnerText
                         Return paramValue
@@ -847,12 +847,12 @@ Public Class AVSettings
     ''' "00:01:23.45"), is converted to seconds. Returns "" when no duration is found or the run
     ''' fails.
     ''' </summary>
-    Private Function getDuration(ByVal fileName As String)
+    Private Function getDuration(ByVal ffmpegArguments As String)
         Dim myProcess As New Process()
         Dim durationString As String = ""
         Try
             With myProcess.StartInfo
-                .Arguments = fileName
+                .Arguments = ffmpegArguments
                 .FileName = StringExtensions.ffmpegPath
                 .CreateNoWindow = True
                 .UseShellExecute = False
