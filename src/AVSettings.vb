@@ -386,14 +386,14 @@ Public Class AVSettings
     Private Sub listboxSubOptions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listboxSubOptions.SelectedIndexChanged
         Try
             setOptionsToDefault()
-            ' This local shadows the field of the same name, so selecting a preset never updates
-            ' the field; only btnOk_Click and btnApplyPresets_Click assign it.
-            Dim avconversionParametersFrmListBox As Object = getAVConversionParameters(listboxSubOptions.SelectedItem.ToString)
-            Dim extension As String = splitSeperatedByString(avconversionParametersFrmListBox, ",")(1)
+            ' Selecting a preset never updates the field avconversionParametersFrmListBox; only
+            ' btnOk_Click and btnApplyPresets_Click assign it.
+            Dim presetParameters As Object = getAVConversionParameters(listboxSubOptions.SelectedItem.ToString)
+            Dim extension As String = splitSeperatedByString(presetParameters, ",")(1)
             ' Everything from the first comma on is dropped, so a preset's parameter text must not
             ' contain a comma or it is cut short here.
-            avconversionParametersFrmListBox = avconversionParametersFrmListBox.SubString(0, avconversionParametersFrmListBox.ToString.IndexOf(","))
-            structAVconversionParametersValue = parseAVconversionParameters(avconversionParametersFrmListBox)
+            presetParameters = presetParameters.SubString(0, presetParameters.ToString.IndexOf(","))
+            structAVconversionParametersValue = parseAVconversionParameters(presetParameters)
             ' The last three entries include a leading dot, so they match only extension text that
             ' carries the dot.
             Dim audioOnlyTypes() As String = _
@@ -490,12 +490,12 @@ Public Class AVSettings
         If comboboxVideoBitrate.Items.Contains(presetValuesStruct.videobitrate) Then comboboxVideoBitrate.SelectedItem = presetValuesStruct.videobitrate
 
     End Sub
-    'structAVconversionParameterValue is object because unless it is object, return value in function setUserEnteredConversionParameterWithPreset cannot be returned to it (i.e.type mis-match).
-    Private Sub updateConversionParametersWithUserEnteredValue(ByVal structAVconversionParametersValue)
-        avconversionParameters = setUserEnteredConversionParameterWithPreset(structAVconversionParametersValue)
+    'structAVconversionParametersValue is object because unless it is object, return value in function setUserEnteredConversionParameterWithPreset cannot be returned to it (i.e.type mis-match).
+    Private Sub updateConversionParametersWithUserEnteredValue(ByVal presetValues)
+        avconversionParameters = setUserEnteredConversionParameterWithPreset(presetValues)
     End Sub
-    Private Function getUserEnteredConversionParameters(ByVal avconversionParametersFrmListBox)
-        Dim structConversionParameters As structAvconversionParameters = avconversionParametersFrmListBox
+    Private Function getUserEnteredConversionParameters(ByVal presetValues)
+        Dim structConversionParameters As structAvconversionParameters = presetValues
         structConversionParameters.aspectratio = comboboxAspectRatio.SelectedItem
         structConversionParameters.audiobitrate = comboboxAudioBitrate.SelectedItem
         ' Any choice other than Mono, including Default, becomes two channels.
@@ -514,36 +514,36 @@ Public Class AVSettings
         structConversionParameters.videobitrate = comboboxVideoBitrate.SelectedItem
         Return structConversionParameters
     End Function
-    Private Function setUserEnteredConversionParameterWithPreset(ByVal structAVconversionParametersValue)
+    Private Function setUserEnteredConversionParameterWithPreset(ByVal presetValues)
         Try
             Const defaultString As String = "Default"
             ' The field still carries the ",<third child>" suffix from getAVConversionParameters.
             ' btnApplyPresets_Click keeps only the part before the first comma.
-            Dim avconversionParameters As String = avconversionParametersFrmListBox
-            Dim presetConversionParameterstruct As structAvconversionParameters = getUserEnteredConversionParameters(structAVconversionParametersValue)
+            Dim updatedParameters As String = avconversionParametersFrmListBox
+            Dim presetConversionParameterstruct As structAvconversionParameters = getUserEnteredConversionParameters(presetValues)
             If presetConversionParameterstruct.size <> "0x0" Then
-                avconversionParameters = replaceSubStringBetweenOrConcat(avconversionParameters, presetConversionParameterstruct.size, "-s ", " -")
+                updatedParameters = replaceSubStringBetweenOrConcat(updatedParameters, presetConversionParameterstruct.size, "-s ", " -")
             End If
             If presetConversionParameterstruct.aspectratio <> defaultString Then
-                avconversionParameters = replaceSubStringBetweenOrConcat(avconversionParameters, presetConversionParameterstruct.aspectratio, "-aspect ", " -")
+                updatedParameters = replaceSubStringBetweenOrConcat(updatedParameters, presetConversionParameterstruct.aspectratio, "-aspect ", " -")
             End If
             If presetConversionParameterstruct.samplerate <> defaultString Then
-                avconversionParameters = replaceSubStringBetweenOrConcat(avconversionParameters, presetConversionParameterstruct.samplerate, "-ar ", " -")
+                updatedParameters = replaceSubStringBetweenOrConcat(updatedParameters, presetConversionParameterstruct.samplerate, "-ar ", " -")
             End If
             If presetConversionParameterstruct.audiobitrate <> defaultString Then
-                avconversionParameters = replaceSubStringBetweenOrConcat(avconversionParameters, presetConversionParameterstruct.audiobitrate, "-ab ", " -")
+                updatedParameters = replaceSubStringBetweenOrConcat(updatedParameters, presetConversionParameterstruct.audiobitrate, "-ab ", " -")
 
             End If
             If presetConversionParameterstruct.framerate <> defaultString Then
-                avconversionParameters = replaceSubStringBetweenOrConcat(avconversionParameters, presetConversionParameterstruct.framerate, "-r ", " -")
+                updatedParameters = replaceSubStringBetweenOrConcat(updatedParameters, presetConversionParameterstruct.framerate, "-r ", " -")
             End If
             If presetConversionParameterstruct.audiochannels <> defaultString Then
-                avconversionParameters = replaceSubStringBetweenOrConcat(avconversionParameters, presetConversionParameterstruct.audiochannels, "-ac ", " -")
+                updatedParameters = replaceSubStringBetweenOrConcat(updatedParameters, presetConversionParameterstruct.audiochannels, "-ac ", " -")
             End If
             If presetConversionParameterstruct.videobitrate <> defaultString Then
-                avconversionParameters = replaceSubStringBetweenOrConcat(avconversionParameters, presetConversionParameterstruct.videobitrate, "-b ", " -")
+                updatedParameters = replaceSubStringBetweenOrConcat(updatedParameters, presetConversionParameterstruct.videobitrate, "-b ", " -")
             End If
-            Return avconversionParameters
+            Return updatedParameters
         Catch ex As Exception
             dlgMsgBox.DlgMsgBox_show(My.Resources.ErrorinimplementinguserenteredchangestoPresets & ": " & ex.ToString, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' On failure the unchanged preset text is returned, including its comma suffix.
