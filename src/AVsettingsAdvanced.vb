@@ -68,8 +68,8 @@ Public Class AVsettingsAdvanced
     ''' totalTime has to be set before ShowDialog, because the OK handler reads it while the dialog
     ''' is open.
     ''' </summary>
-    Public Sub AVsettingsAdvanced_Preload(ByVal i As Object)
-        totalTime = i
+    Public Sub AVsettingsAdvanced_Preload(ByVal fileDuration As Object)
+        totalTime = fileDuration
         Me.ShowDialog()
     End Sub
 
@@ -126,7 +126,7 @@ Public Class AVsettingsAdvanced
     ''' This runs on Validated. Only a plain number is converted, so text that has a colon is left
     ''' as typed.
     ''' </summary>
-    Private Sub txtboxDuration_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtboxDuration.Validated
+    Private Sub txtboxDuration_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtboxDuration.Validated
         Dim secs As String = txtboxDuration.Text
         If IsNumeric(secs) Then
             txtboxDuration.Text = StringExtensions.convertsecondstoTime(secs)
