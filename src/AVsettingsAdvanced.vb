@@ -1,6 +1,6 @@
 Public Class AVsettingsAdvanced
 
-#Region " Public Veriables "
+#Region " Public Variables "
 
     Public Starttime As String = "00:00:00"
     Public duration As String = "Full"
