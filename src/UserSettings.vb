@@ -62,7 +62,7 @@ Public Class UserSettings
         'Initial theme
         SetTheme()
 
-        'Sets tht number of threads
+        'Sets the number of threads
         setMultilingualThreads()
 
         'Assigns
@@ -155,7 +155,7 @@ Public Class UserSettings
 
     End Sub
 
-    'Sets tht number of threads
+    'Sets the number of threads
     Private Sub setMultilingualThreads()
         ' This order fixes the index saved in My.Settings.Threads, e.g. 2 means AboveNormal, so
         ' reordering changes the meaning of saved values. Replacing the designer items lets the
