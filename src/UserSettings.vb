@@ -38,7 +38,7 @@ Public Class UserSettings
         My.Settings.Threads = comboboxThreads.SelectedIndex
 
         'Combobox values
-        If comboboxThemesChange() Or comboboxLanguageChangedThenChange() Then
+        If themeSelectionChanged() Or languageSelectionChanged() Then
             ' Only themeChanged receives the new skin. My.Settings.Theme, which the styling code
             ' reads, is not written here.
             themeChanged = comboboxSkins.SelectedItem
@@ -307,7 +307,7 @@ Public Class UserSettings
     End Sub
 
     'Method to check if 'comboboxLanguage.SelectedItem' has changed
-    Function comboboxLanguageChangedThenChange()
+    Function languageSelectionChanged()
 
         If Not My.Settings.Language = comboboxLanguage.SelectedItem Then
             Return True
@@ -318,7 +318,7 @@ Public Class UserSettings
     End Function
 
     'Method to check if 'comboboxSkins.SelectedItem' has changed
-    Function comboboxThemesChange()
+    Function themeSelectionChanged()
 
         If Not themeChanged = comboboxSkins.SelectedItem Then
             Return True
