@@ -332,7 +332,7 @@ Public Class UserSettings
     ''' Handles every editable control on the General tab. Any change enables Apply and gives it the
     ''' active look of the current theme.
     ''' </summary>
-    Private Sub comboboxAfterConversion_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+    Private Sub generalSetting_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
     comboboxSkins.SelectedIndexChanged, _
     comboboxLanguage.SelectedIndexChanged, _
     comboboxThreads.SelectedIndexChanged, _
