@@ -477,7 +477,7 @@ Partial Public Class FileConverter
         If strStatus.Contains("Duration:") Then
             'ffmpeg on start outputs a line with the file info
             'calculate the progressbar settings
-            Dim strDurationinSeconds As String = calculateDurationInSeconds(SubStringBetween(NoWhiteSpace(strStatus.ToString), "Duration:", ",")) 'get the file duration indicator
+            Dim strDurationinSeconds As String = calculateDurationInSeconds(SubStringBetween(NoWhiteSpace(strStatus), "Duration:", ",")) 'get the file duration indicator
 
             ' A zero duration leaves the bar on its default 0 to 100 range.
             If strDurationinSeconds <> 0 Then        'procceed only if the file has a duration value
@@ -487,9 +487,9 @@ Partial Public Class FileConverter
             End If
         End If
 
-        If strStatus.ToString.IndexOf("size=") <> -1 Then
-            Dim remStr As String = SubStringBetween(NoWhiteSpace(strStatus.ToString), "size=", "kB")
-            Dim remTimeStr As String = SubStringBetween(NoWhiteSpace(strStatus.ToString), "time=", "bitrate")
+        If strStatus.IndexOf("size=") <> -1 Then
+            Dim remStr As String = SubStringBetween(NoWhiteSpace(strStatus), "size=", "kB")
+            Dim remTimeStr As String = SubStringBetween(NoWhiteSpace(strStatus), "time=", "bitrate")
             ' The time= value is read as whole seconds, as the duration is, so "time=00:00:12.34"
             ' gives 12. It must stay within 0 to Maximum for the bar to accept it.
             Dim remTimeStrInt As Integer = calculateDurationInSeconds(remTimeStr)

@@ -157,7 +157,7 @@ Partial Public Class FileConverter
    Private Sub BackgroundWorkerDocumentConverter_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerDocumentConversion.ProgressChanged
       ' UserState must not be Nothing. The bar is set to 40 whatever percentage is reported.
       Dim filename As String = e.UserState.ToString().NoWhiteSpace
-      updateProgressStatus(40, filename.ToString)
+      updateProgressStatus(40, filename)
    End Sub
 
    Private Sub BackgroundWorkerImageConversion_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerImage.RunWorkerCompleted

@@ -110,7 +110,7 @@ Partial Public Class FolderConverter
 
 
                                 'Addinternal name
-                                destfilesList(convertedfiles) = "" & System.IO.Path.GetDirectoryName(temploc) & "\" & System.IO.Path.GetFileNameWithoutExtension(temploc) & "s.html" & ""
+                                destfilesList(convertedfiles) = System.IO.Path.GetDirectoryName(temploc) & "\" & System.IO.Path.GetFileNameWithoutExtension(temploc) & "s.html"
 
                                 'handle file names etc for new file to be copied converted
                                 tempfilewithext = textboxDestinationFolder.Text & "\" & Path.GetFileNameWithoutExtension(f) & "." & fromFile
@@ -285,7 +285,7 @@ Partial Public Class FolderConverter
 
                     Dim ext = textboxDestinationFolder.Text & "\" & Path.GetFileName(Path.ChangeExtension(f, toFile))
 
-                    If File.Exists(ext.ToString) Then
+                    If File.Exists(ext) Then
                         ' An existing destination gets the SameFileName resource text inserted
                         ' before its extension, e.g. photo.png becomes photo<text>.png.
                         ext = Path.GetDirectoryName(ext) & "\" & Path.GetFileNameWithoutExtension(ext) & My.Resources.SameFileName & Path.GetExtension(ext)
@@ -439,7 +439,7 @@ Partial Public Class FolderConverter
                         tempoutputname = textboxDestinationFolder.Text & "\" & Path.GetFileName(Path.ChangeExtension(f, toFile))
 
 
-                        If File.Exists(tempoutputname.ToString) Then
+                        If File.Exists(tempoutputname) Then
 
                             tempoutputname = Path.GetDirectoryName(tempoutputname) & "\" & Path.GetFileNameWithoutExtension(tempoutputname) & My.Resources.SameFileName & Path.GetExtension(tempoutputname)
 

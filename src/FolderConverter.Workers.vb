@@ -136,7 +136,7 @@ Partial Public Class FolderConverter
         Dim shortStr As String = StringExtensions.NoWhiteSpace(e.UserState.ToString())
         ' Document conversion reports no percentage, so the bar is held at 40 and only the label
         ' text changes.
-        updateProgressStatus(40, shortStr.ToString())
+        updateProgressStatus(40, shortStr)
     End Sub
 
     Private Sub BackgroundWorkerPdftoHtml_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerPdftoHtml.DoWork
