@@ -212,7 +212,6 @@ Partial Public Class FileConverter
     ''' </summary>
     Public Function pdfToHtml(ByVal FromFile As String, ByVal ToFile As String)
         Dim tempFile As String
-        Dim sToFile As String
         Try
             pdftohtmlProcess = New Process
             pdftohtmlProcess.StartInfo.FileName = pdftohtmlPath
@@ -229,8 +228,7 @@ Partial Public Class FileConverter
             pdftohtmlProcess.Close()
             ' The returned name is the target base name plus "s.html". For example, C:\t\doc.html
             ' gives C:\t\docs.html.
-            sToFile = System.IO.Path.GetDirectoryName(ToFile) + "\" + System.IO.Path.GetFileNameWithoutExtension(ToFile) + "s.html"
-            Return sToFile
+            Return System.IO.Path.GetDirectoryName(ToFile) + "\" + System.IO.Path.GetFileNameWithoutExtension(ToFile) + "s.html"
         Catch ex As Exception
             dlgMsgBox.DlgMsgBox_show(My.Resources.CouldnotconvertfromPDF + ex.ToString, My.Resources.strError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Return False

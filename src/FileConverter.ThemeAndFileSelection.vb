@@ -240,9 +240,7 @@ Partial Public Class FileConverter
                 sfd.Filter = "*.*|*.*"
                 ' Starts the save dialog on the source file name without its extension.
                 sfd.FileName = Path.GetFileNameWithoutExtension(textboxSourcePath.Text)
-                Dim result As DialogResult = Nothing
-                result = sfd.ShowDialog
-                If result = Windows.Forms.DialogResult.OK Then
+                If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' Only the folder and base name are kept, so any extension typed in the dialog is
                     ' dropped, e.g. D:\out\clip.avi becomes D:\out\clip.
                     textboxDestinationPath.Text = Path.GetDirectoryName(sfd.FileName) + "\" + Path.GetFileNameWithoutExtension(sfd.FileName)

@@ -156,8 +156,7 @@ Partial Public Class FileConverter
 
    Private Sub BackgroundWorkerDocumentConverter_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerDocumentConversion.ProgressChanged
       ' UserState must not be Nothing. The bar is set to 40 whatever percentage is reported.
-      Dim filename As String = e.UserState.ToString().NoWhiteSpace
-      updateProgressStatus(40, filename)
+      updateProgressStatus(40, e.UserState.ToString().NoWhiteSpace)
    End Sub
 
    Private Sub BackgroundWorkerImageConversion_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerImage.RunWorkerCompleted

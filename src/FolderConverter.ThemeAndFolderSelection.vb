@@ -208,10 +208,9 @@ Partial Public Class FolderConverter
                 ' The dialog starts in the last used folder only when that folder is set and still
                 ' exists.
                 If (Not folder = Nothing) And System.IO.Directory.Exists(folder) Then .SelectedPath = folder
-                Dim result As DialogResult = .ShowDialog()
                 ' On Cancel nothing changes: the displayed folder and lastOpenFolder both keep
                 ' their previous values.
-                If result = DialogResult.OK Then
+                If .ShowDialog() = DialogResult.OK Then
                     updateFolderDetails(.SelectedPath)
                     My.Settings.lastOpenFolder = .SelectedPath
                     My.Settings.Save()
@@ -267,9 +266,8 @@ Partial Public Class FolderConverter
                 End If
             End With
 
-            Dim files = FileOperations.GetFilesRecursive(fromFolder, "")
             Dim filesArray As String()
-            filesArray = files.ToArray
+            filesArray = FileOperations.GetFilesRecursive(fromFolder, "").ToArray
             Dim counter As Integer = 0
             Dim max As Object = filesArray.Length - 1
             ' The array is sized to the file count because each file adds at most one extension.

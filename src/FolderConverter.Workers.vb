@@ -133,10 +133,9 @@ Partial Public Class FolderConverter
     Private Sub BackgroundWorkerDocumentConverter_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerDocumentConversion.ProgressChanged
         'update progress
 
-        Dim shortStr As String = StringExtensions.NoWhiteSpace(e.UserState.ToString())
         ' Document conversion reports no percentage, so the bar is held at 40 and only the label
         ' text changes.
-        updateProgressStatus(40, shortStr)
+        updateProgressStatus(40, StringExtensions.NoWhiteSpace(e.UserState.ToString()))
     End Sub
 
     Private Sub BackgroundWorkerPdftoHtml_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerPdftoHtml.DoWork
