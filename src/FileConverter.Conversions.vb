@@ -107,7 +107,6 @@ Partial Public Class FileConverter
     End Sub
     
     Private Sub ConvertDocument(ByVal ToFileType As String)
-        Dim strToFile As String = (textboxDestinationPath.Text + "." + ToFileType)
         Dim strFromFile As String = textboxSourcePath.Text
         Dim strFromFiletype As String = System.IO.Path.GetExtension(textboxSourcePath.Text)
         Dim strtempToFile As String = textboxDestinationPath.Text + "." + ToFileType
@@ -211,7 +210,6 @@ Partial Public Class FileConverter
     ''' the two apart.
     ''' </summary>
     Public Function pdfToHtml(ByVal FromFile As String, ByVal ToFile As String)
-        Dim tempFile As String
         Try
             pdftohtmlProcess = New Process
             pdftohtmlProcess.StartInfo.FileName = pdftohtmlPath

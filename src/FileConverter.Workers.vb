@@ -8,7 +8,6 @@ Partial Public Class FileConverter
    ''' empty string, not Nothing.
    ''' </summary>
    Public Function getDefaultConversionSubParameters(ByVal convertOptionSelected As String) As Object
-      Dim subparameter As String = ""
       ' ToLower makes the match case-insensitive. A Nothing argument throws here before any case
       ' is tried.
       Select Case convertOptionSelected.ToLower

@@ -31,7 +31,6 @@ Partial Public Class FolderConverter
                 ' The target format comes from the clicked button's text, e.g. "PDF" becomes
                 ' "pdf".
                 Dim fromFile As String = btn.Text.ToLower
-                Dim toFile As String = "*." & fromFile
 
                 ' The combo text is expected to include the dot: ".pdf" gives "*.pdf", which is
                 ' what the PDF branch below checks for.
