@@ -75,18 +75,18 @@ Partial Public Class FileConverter
             dehighlightButton(buttonselected)
             highlightButton(bttn)
             buttonselected = bttn
-            Dim x As String
-            x = bttn.Text                                   'get the output file extension
-            x = x.ToLower
+            Dim toFileType As String
+            toFileType = bttn.Text                          'get the output file extension
+            toFileType = toFileType.ToLower
 
             Dim strFromFile As String
-            Dim strToFileExt As String
+            Dim strFromFileExt As String
             Dim strToFile As String
             strFromFile = textboxSourcePath.Text            'get the input file path
-            strToFileExt = System.IO.Path.GetExtension(textboxSourcePath.Text)   'get the extension of the input file path
+            strFromFileExt = System.IO.Path.GetExtension(textboxSourcePath.Text)   'get the extension of the input file path
             ' The destination box holds a path with no extension. For example, C:\out\report with
             ' "pdf" becomes C:\out\report.pdf.
-            strToFile = (textboxDestinationPath.Text + "." + x)
+            strToFile = (textboxDestinationPath.Text + "." + toFileType)
 
             If chkFromFileEntered(strFromFile, strToFile) Then
                 updateProgressStatus(10, My.Resources.Starting)
@@ -264,12 +264,12 @@ Partial Public Class FileConverter
             highlightButton(bttn)
             buttonselected = bttn
 
-            Dim x As String
-            x = bttn.Text
-            x = x.ToLower
+            Dim toFileType As String
+            toFileType = bttn.Text
+            toFileType = toFileType.ToLower
             
             Dim strToFile As String
-            strToFile = textboxDestinationPath.Text + "." + x
+            strToFile = textboxDestinationPath.Text + "." + toFileType
             Dim strFromFile As String
             strFromFile = textboxSourcePath.Text
             If chkFromFileEntered(strFromFile, strToFile) Then

@@ -30,7 +30,7 @@ Partial Public Class FolderConverter
 
                 ' The target format comes from the clicked button's text, e.g. "PDF" becomes
                 ' "pdf".
-                Dim fromFile As String = btn.Text.ToLower
+                Dim toFileType As String = btn.Text.ToLower
 
                 ' The combo text is expected to include the dot: ".pdf" gives "*.pdf", which is
                 ' what the PDF branch below checks for.
@@ -63,7 +63,7 @@ Partial Public Class FolderConverter
                 ' becomes HTML in a temp folder, then that HTML is converted to the target format.
                 If searchKey = "*.pdf" Then
 
-                    If fromFile <> "html" Then
+                    If toFileType <> "html" Then
 
                         'FOR PDF FILES
                         totalfiles = (filesList.Length)
@@ -112,7 +112,7 @@ Partial Public Class FolderConverter
                                 destfilesList(convertedfiles) = System.IO.Path.GetDirectoryName(temploc) & "\" & System.IO.Path.GetFileNameWithoutExtension(temploc) & "s.html"
 
                                 'handle file names etc for new file to be copied converted
-                                tempfilewithext = textboxDestinationFolder.Text & "\" & Path.GetFileNameWithoutExtension(f) & "." & fromFile
+                                tempfilewithext = textboxDestinationFolder.Text & "\" & Path.GetFileNameWithoutExtension(f) & "." & toFileType
 
                                 ' A missing HTML file ends the whole batch through Exit Try. The
                                 ' remaining files are skipped, and the controls are re-enabled
@@ -136,7 +136,7 @@ Partial Public Class FolderConverter
 
                         Next
 
-                    ElseIf fromFile = "html" Then
+                    ElseIf toFileType = "html" Then
 
                         'FOR PDF FILES
                         totalfiles = (filesList.Length)
@@ -192,7 +192,7 @@ Partial Public Class FolderConverter
 
                             ' Subfolder structure is not kept: C:\in\sub\a.doc converted to odt
                             ' becomes <destination>\a.odt.
-                            tempfilex = textboxDestinationFolder.Text & "\" & Path.GetFileName(Path.ChangeExtension(f, "." & fromFile))
+                            tempfilex = textboxDestinationFolder.Text & "\" & Path.GetFileName(Path.ChangeExtension(f, "." & toFileType))
 
                             BackgroundWorkerDocumentConversion.RunWorkerAsync(New Object() {f, tempfilex})
 
@@ -252,10 +252,10 @@ Partial Public Class FolderConverter
             buttonselected = btn
 
             'For FILTers
-            Dim fromFile As String = btn.Text.ToLower
+            Dim toFileType As String = btn.Text.ToLower
 
             ' ChangeExtension is given the dotted form, e.g. ".png".
-            Dim toFile As String = "." & fromFile
+            Dim toFile As String = "." & toFileType
 
             Dim searchKey = "*" & comboboxFromFileType.Text
 
