@@ -140,14 +140,14 @@ Partial Public Class FileConverter
    End Sub
 
    Private Sub BackgroundWorkerDocumentConversion_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerDocumentConversion.DoWork
-      ' Params(0) is the conversion type and Params(1) the input path.
+      ' Params(0) is the source path and Params(1) the destination path.
       Dim Params As Object() = e.Argument
-      Dim FileConversionType As String = Params(0)
-      Dim filepathinput As String = Params(1)
+      Dim SourceFilePath As String = Params(0)
+      Dim DestinationFilePath As String = Params(1)
 
       ' Exceptions are raised again, so RunWorkerCompleted shows them on the form's thread.
       Try
-         If UnoConversion.OOOConvert(FileConversionType, filepathinput) <> "True" Then conversionFailed = True
+         If UnoConversion.OOOConvert(SourceFilePath, DestinationFilePath) <> "True" Then conversionFailed = True
       Catch ex As Exception
          Throw
       End Try
@@ -215,11 +215,11 @@ Partial Public Class FileConverter
    End Sub
 
    Private Sub BackgroundWorkerPdftoHtml_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerPdftoHtml.DoWork
-      ' Params(0) is the full pdftohtml argument string and Params(1) the input path, used only to
-      ' derive the output name.
+      ' Params(0) is the full pdftohtml argument string and Params(1) the output path, used only to
+      ' derive the html file name.
       Dim Params As Object() = e.Argument
       Dim filenamearguments As String = Params(0)
-      Dim filepathinput As String = Params(1)
+      Dim DestinationFilePath As String = Params(1)
 
       Try
          ' The same Process object is reused, so StartInfo is set again before each start.
@@ -236,7 +236,7 @@ Partial Public Class FileConverter
          pdftohtmlProcess.WaitForExit()
 
          '' pdftohtml writes its html output with an s appended to the file name
-         tmpHtmlFile = Path.GetDirectoryName(filepathinput) & "\" & Path.GetFileNameWithoutExtension(filepathinput) & "s.html"
+         tmpHtmlFile = Path.GetDirectoryName(DestinationFilePath) & "\" & Path.GetFileNameWithoutExtension(DestinationFilePath) & "s.html"
       Catch ex As Exception
          ' RunWorkerCompleted shows the error on the form's thread.
          Throw

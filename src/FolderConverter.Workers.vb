@@ -140,17 +140,17 @@ Partial Public Class FolderConverter
 
     Private Sub BackgroundWorkerPdftoHtml_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerPdftoHtml.DoWork
 
-        Dim SourceFilePathArgs, DestinationFilePathArgs As String
+        Dim filenamearguments, DestinationFilePath As String
         Dim argument As Object() = e.Argument
-        SourceFilePathArgs = argument(0)
-        DestinationFilePathArgs = argument(1)
+        filenamearguments = argument(0)
+        DestinationFilePath = argument(1)
 
         Try
             Dim processStartinfo As System.Diagnostics.ProcessStartInfo
             ' StartInfo is set on the shared pdftohtmlProcess instance, so btnCancel_Click can
             ' kill this same process.
             processStartinfo = pdftohtmlProcess.StartInfo
-            processStartinfo.Arguments = SourceFilePathArgs
+            processStartinfo.Arguments = filenamearguments
             processStartinfo.FileName = StringExtensions.pdftohtmlPath
             processStartinfo.CreateNoWindow = True
             ' With UseShellExecute False, FileName is started directly, and CreateNoWindow only
@@ -172,19 +172,19 @@ Partial Public Class FolderConverter
     Private Sub BackgroundWorkerImage_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerImage.DoWork
 
         Dim argument As Object() = e.Argument
-        Dim argsConvertedFilePath As String = argument(0)
-        'temp file
-        Dim tempFilePath As String = argument(1)
+        Dim filepathinput As String = argument(0)
+        'output file
+        Dim filepathoutput As String = argument(1)
 
         ' Stored before loading, so the setting holds this path even when the conversion below
         ' fails.
-        My.Settings.tempfile = tempFilePath
+        My.Settings.tempfile = filepathoutput
 
         Try
             Dim bitmap As Bitmap
-            ' Loads the source into a Bitmap and writes it back through DevIL to the temp path.
-            bitmap = DevIL.DevIL.LoadBitmap(argsConvertedFilePath)
-            DevIL.DevIL.SaveBitmap(tempFilePath, bitmap)
+            ' Loads the source into a Bitmap and writes it back through DevIL to the output path.
+            bitmap = DevIL.DevIL.LoadBitmap(filepathinput)
+            DevIL.DevIL.SaveBitmap(filepathoutput, bitmap)
             bitmap.Dispose()
         Catch ex As Exception
             ' RunWorkerCompleted shows the error on the form's thread.
