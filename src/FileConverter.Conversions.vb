@@ -139,9 +139,9 @@ Partial Public Class FileConverter
                     updateProgressStatus(30, My.Resources.Starting)
                     ' Both paths are quoted so that paths with spaces reach the tool as single
                     ' arguments.
-                    Dim strtoFileName As String = " """ & strFromFile & """" & " " & """" + tmpPath + """"
+                    Dim filenamearguments As String = " """ & strFromFile & """" & " " & """" + tmpPath + """"
 
-                    BackgroundWorkerPdftoHtml.RunWorkerAsync(New Object() {strtoFileName, tmpPath})  'run the conversion
+                    BackgroundWorkerPdftoHtml.RunWorkerAsync(New Object() {filenamearguments, tmpPath})  'run the conversion
                     ' Wait here for the pdf to html step. Application.DoEvents keeps the form
                     ' painting. The tmpHtmlFile check below depends on this wait having ended
                     ' first.
@@ -172,8 +172,8 @@ Partial Public Class FileConverter
 
                     ' pdftohtml gets the output path without an extension. Here that is
                     ' D:\out\report\report.
-                    Dim strtoFileName As String = " """ & strFromFile & """ " & """" & System.IO.Path.GetDirectoryName(strtempToFile) & "\" & System.IO.Path.GetFileNameWithoutExtension(strtempToFile) & """"
-                    BackgroundWorkerPdftoHtml.RunWorkerAsync(New Object() {strtoFileName, strtempToFile})
+                    Dim filenamearguments As String = " """ & strFromFile & """ " & """" & System.IO.Path.GetDirectoryName(strtempToFile) & "\" & System.IO.Path.GetFileNameWithoutExtension(strtempToFile) & """"
+                    BackgroundWorkerPdftoHtml.RunWorkerAsync(New Object() {filenamearguments, strtempToFile})
                     While BackgroundWorkerPdftoHtml.IsBusy
                         Application.DoEvents()
                     End While

@@ -74,7 +74,7 @@ Partial Public Class FolderConverter
                         i = 1
 
 
-                        Dim pdftohtmlext As String
+                        Dim filenamearguments As String
 
                         Dim temploc As String
 
@@ -95,9 +95,9 @@ Partial Public Class FolderConverter
                                 Directory.CreateDirectory(temploc)
                                 temploc = temploc & "\" & System.IO.Path.GetFileNameWithoutExtension(temploc)
 
-                                pdftohtmlext = " """ & f & """" & " " & """" & Path.GetDirectoryName(temploc) & "\" & Path.GetFileNameWithoutExtension(temploc) & """"
+                                filenamearguments = " """ & f & """" & " " & """" & Path.GetDirectoryName(temploc) & "\" & Path.GetFileNameWithoutExtension(temploc) & """"
 
-                                BackgroundWorkerPdftoHtml.RunWorkerAsync(New Object() {pdftohtmlext, temploc})
+                                BackgroundWorkerPdftoHtml.RunWorkerAsync(New Object() {filenamearguments, temploc})
 
                                 ' RunWorkerAsync throws while the worker is still busy, so each
                                 ' file must finish before the next one starts. DoEvents keeps the
@@ -159,9 +159,9 @@ Partial Public Class FolderConverter
                                 Directory.CreateDirectory(tempfilex)
                                 tempfilex = tempfilex & "\" & Path.GetFileNameWithoutExtension(tempfilex)
 
-                                Dim temppdf = " """ & f & """" & " " & """" & Path.GetDirectoryName(tempfilex) & "\" & Path.GetFileNameWithoutExtension(tempfilex) & """"
+                                Dim filenamearguments = " """ & f & """" & " " & """" & Path.GetDirectoryName(tempfilex) & "\" & Path.GetFileNameWithoutExtension(tempfilex) & """"
 
-                                BackgroundWorkerPdftoHtml.RunWorkerAsync(New Object() {temppdf, tempfilex})
+                                BackgroundWorkerPdftoHtml.RunWorkerAsync(New Object() {filenamearguments, tempfilex})
 
                                 While BackgroundWorkerPdftoHtml.IsBusy
                                     Application.DoEvents()
