@@ -428,8 +428,8 @@ Partial Public Class FileConverter
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackGroundWorker1.DoWork
 
         Dim parts As Object() = e.Argument
-        Dim prm1 As String = parts(0)
-        Dim prm2 As String = parts(1)
+        Dim ffmpegArguments As String = parts(0)
+        Dim ffmpegExe As String = parts(1)
 
         Try
 
@@ -437,8 +437,8 @@ Partial Public Class FileConverter
             ' ffmpeg_process must already hold a Process instance. This worker only fills in its
             ' StartInfo and never creates one.
             With ffmpeg_process.StartInfo
-                .Arguments = prm1
-                .FileName = prm2
+                .Arguments = ffmpegArguments
+                .FileName = ffmpegExe
                 .CreateNoWindow = True
                 .UseShellExecute = False
                 ' UseShellExecute must be False for the redirects to work. ffmpeg writes its
@@ -447,14 +447,14 @@ Partial Public Class FileConverter
                 .RedirectStandardError = True
             End With
             ffmpeg_process.Start() 'Start ffmpeg_process
-            Dim strout As StreamReader = ffmpeg_process.StandardError  'Collect Progress Report Updates
-            Dim xString As String
+            Dim errorReader As StreamReader = ffmpeg_process.StandardError  'Collect Progress Report Updates
+            Dim outputLine As String
             ' ReadLine blocks until ffmpeg writes a line, so HasExited is only tested between
             ' lines. Lines still in the stream when ffmpeg exits are not reported.
             While Not ffmpeg_process.HasExited  'End loop after ffmpeg_process finished
-                xString = strout.ReadLine()  'Read the Progress Line
-                If xString IsNot Nothing Then
-                    BackGroundWorker1.ReportProgress(0, xString)
+                outputLine = errorReader.ReadLine()  'Read the Progress Line
+                If outputLine IsNot Nothing Then
+                    BackGroundWorker1.ReportProgress(0, outputLine)
                 End If
                 System.Threading.Thread.Sleep(500)
             End While

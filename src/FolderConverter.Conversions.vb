@@ -408,7 +408,7 @@ Partial Public Class FolderConverter
 
                 Dim tempoutputname As String
                 Dim tempoutputfiletitle As String
-                Dim extract As String
+                Dim StrFullParam As String
 
                 'Disable user selections
                 flowpanelFldrConversions.Enabled = False
@@ -446,13 +446,13 @@ Partial Public Class FolderConverter
 
                         ' -y lets the encoder overwrite without asking. It runs with no window, so
                         ' a prompt could not be answered.
-                        extract = " -i " & """" & f & """" & " " & avconversionParameters & " -y " & """" & tempoutputname & """"
+                        StrFullParam = " -i " & """" & f & """" & " " & avconversionParameters & " -y " & """" & tempoutputname & """"
 
                         BackgroundWorker1.WorkerSupportsCancellation = True
                         BackgroundWorker1.WorkerReportsProgress = True
 
                         ' Only the first element, the argument string, is read by DoWork.
-                        BackgroundWorker1.RunWorkerAsync(New Object() {extract, Nothing})
+                        BackgroundWorker1.RunWorkerAsync(New Object() {StrFullParam, Nothing})
 
                         While BackgroundWorker1.IsBusy
                             Application.DoEvents()
@@ -495,11 +495,11 @@ Partial Public Class FolderConverter
 
             Dim workerArguments As Object() = e.Argument
 
-            Dim extract As String = workerArguments(0)
+            Dim ffmpegArguments As String = workerArguments(0)
 
             'Now start converting
             With ffmpeg_process.StartInfo
-                .Arguments = extract
+                .Arguments = ffmpegArguments
                 .FileName = ffmpegPath
                 .CreateNoWindow = True
                 .UseShellExecute = False
@@ -509,15 +509,15 @@ Partial Public Class FolderConverter
 
             ffmpeg_process.Start()
 
-            Dim sLine As System.IO.StreamReader
+            Dim errorReader As System.IO.StreamReader
             ' The encoder writes its duration and progress lines to standard error, so that stream
             ' is the one read.
-            sLine = ffmpeg_process.StandardError
+            errorReader = ffmpeg_process.StandardError
 
             ' ReadLine blocks until a line arrives. The 500 ms sleep limits how often progress is
             ' sent to the UI thread.
             Do While ffmpeg_process.HasExited = False
-                outputLine = sLine.ReadLine()
+                outputLine = errorReader.ReadLine()
                 BackgroundWorker1.ReportProgress(0, outputLine)
 
                 System.Threading.Thread.Sleep(500)
