@@ -484,16 +484,16 @@ Partial Public Class FileConverter
         End If
 
         If strStatus.IndexOf("size=") <> -1 Then
-            Dim remStr As String = SubStringBetween(NoWhiteSpace(strStatus), "size=", "kB")
-            Dim remTimeStr As String = SubStringBetween(NoWhiteSpace(strStatus), "time=", "bitrate")
+            Dim filesize As String = SubStringBetween(NoWhiteSpace(strStatus), "size=", "kB")
+            Dim timeStr As String = SubStringBetween(NoWhiteSpace(strStatus), "time=", "bitrate")
             ' The time= value is read as whole seconds, as the duration is, so "time=00:00:12.34"
             ' gives 12. It must stay within 0 to Maximum for the bar to accept it.
-            Dim remTimeStrInt As Integer = calculateDurationInSeconds(remTimeStr)
+            Dim processedvalue As Integer = calculateDurationInSeconds(timeStr)
             ' With no known duration the time cannot be scaled, so the bar is held at 50.
-            If progressbarConversionStatus.Maximum = 100 Then remTimeStrInt = 50 'optional duration remtimestr-int not clear in file properties
+            If progressbarConversionStatus.Maximum = 100 Then processedvalue = 50 'the duration was not found in the file properties
             ' ffmpeg reports size in kB, so it is multiplied by 1024 before GetSize. For example,
             ' 2048 kB gives 2097152 bytes.
-            updateProgressStatus(remTimeStrInt, My.Resources.Converting + Path.GetFileNameWithoutExtension(My.Settings.tempfile) + ". " + GetSize(CDbl(remStr) * 1024))
+            updateProgressStatus(processedvalue, My.Resources.Converting + Path.GetFileNameWithoutExtension(My.Settings.tempfile) + ". " + GetSize(CDbl(filesize) * 1024))
         End If
 
     End Sub
