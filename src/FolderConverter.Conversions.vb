@@ -282,15 +282,15 @@ Partial Public Class FolderConverter
                     'Loop each file and convert them
                     updateProgressStatus(((i / totalfiles) * 100), My.Resources.Converting & i.ToString & "/" & totalfiles.ToString & "- " & f)
 
-                    Dim ext = textboxDestinationFolder.Text & "\" & Path.GetFileName(Path.ChangeExtension(f, toFile))
+                    Dim outputFile = textboxDestinationFolder.Text & "\" & Path.GetFileName(Path.ChangeExtension(f, toFile))
 
-                    If File.Exists(ext) Then
+                    If File.Exists(outputFile) Then
                         ' An existing destination gets the SameFileName resource text inserted
                         ' before its extension, e.g. photo.png becomes photo<text>.png.
-                        ext = Path.GetDirectoryName(ext) & "\" & Path.GetFileNameWithoutExtension(ext) & My.Resources.SameFileName & Path.GetExtension(ext)
+                        outputFile = Path.GetDirectoryName(outputFile) & "\" & Path.GetFileNameWithoutExtension(outputFile) & My.Resources.SameFileName & Path.GetExtension(outputFile)
                     End If
 
-                    BackgroundWorkerImage.RunWorkerAsync(New Object() {f, ext})
+                    BackgroundWorkerImage.RunWorkerAsync(New Object() {f, outputFile})
 
                     While BackgroundWorkerImage.IsBusy
                         Application.DoEvents()
