@@ -294,7 +294,7 @@ Partial Public Class FileConverter
 
 #End Region
 
-    'devil.net image converstion function
+    'devil.net image conversion function
     Public Function ConvertImage(ByVal FromFile, ByVal ToFile)
         ' Returns True after DevIL loads and saves the image, and False after showing an error.
         Try
@@ -476,7 +476,7 @@ Partial Public Class FileConverter
             Dim strDurationinSeconds As String = calculateDurationInSeconds(SubStringBetween(NoWhiteSpace(strStatus), "Duration:", ",")) 'get the file duration indicator
 
             ' A zero duration leaves the bar on its default 0 to 100 range.
-            If strDurationinSeconds <> 0 Then        'procceed only if the file has a duration value
+            If strDurationinSeconds <> 0 Then        'proceed only if the file has a duration value
                 progressbarConversionStatus.Maximum = CInt(strDurationinSeconds)
             Else
                 progressbarConversionStatus.Maximum = 100

@@ -208,7 +208,7 @@ Partial Public Class FileConverter
         ' so an .mp3 file is still offered btnMp3.
         Dim audio As Button() = {btnMp3, btnWma, btnOgg, btnLg, btnMobile, btnAac, btnFlac, btnMp2, btnWav}
         ' Every video extension shares this 32-button list. Eight of its buttons are the same
-        ' controls as in the audio list: Mp3, Wma, Ogg, Lg, Mobile, Flac, Mp2 and Wav. Btnaac is
+        ' controls as in the audio list: Mp3, Wma, Ogg, Lg, Mobile, Flac, Mp2 and Wav. btnAac is
         ' the only audio button missing here.
         Dim video As Button() = {btnAvi, btnFlac, btnMp2, btnWav, btnMp3, btnMp4, btnMpg,
             btn3gp, btnFlv, btnWma, btnWmv, btnAndroid, btnBlackberry, btnBravia, btnDv,

@@ -188,7 +188,7 @@ Partial Public Class FileConverter
             ' The output browse button becomes usable only once a source file has been loaded.
             Me.btnOutputBrowse.Enabled = True
 
-            'set button setings acc to theme
+            'set button settings acc to theme
             If My.Settings.Theme = My.Resources.BlueWheels Then
                 If btnOutputBrowse.Enabled.Equals(True) Then
                     Me.btnOutputBrowse.OuterBorderColor = Color.White

@@ -17,7 +17,7 @@ Partial Public Class FolderConverter
 
         Try
 
-            'Validtion
+            'Validation
             If (validateUserEntry()) Then
 
                 Dim btn As New Button
@@ -240,7 +240,7 @@ Partial Public Class FolderConverter
     Private Sub fnConvertImage(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnJpg.Click, btnPng.Click, _
         btnBmp.Click, btnExr.Click, btnh.Click, btnRaw.Click, btnPbm.Click, btnTiff.Click, btnPcx.Click, btnPsd.Click, btnTga.Click, btnDds.Click, btnHdr.Click, btnJp2.Click, btnPgm.Click, btnPnm.Click, btnSgi.Click, btnBw.Click, btnRgb.Click, btnRgba.Click, btnVtf.Click
 
-        'Validtion
+        'Validation
         If (validateUserEntry()) Then
 
             Dim btn As New Button
@@ -338,7 +338,7 @@ Partial Public Class FolderConverter
             Dim avconversionParameters As String
             Dim destext As String
 
-            'Validtion
+            'Validation
             If (validateUserEntry()) Then
 
                 Dim btn As New Button
@@ -607,7 +607,7 @@ Partial Public Class FolderConverter
     End Sub
 
 
-    'Validate user seltion
+    'Validate user selection
     Private Function validateUserEntry()
 
         If textboxSourceFolder.Text = "" Then
