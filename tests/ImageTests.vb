@@ -34,23 +34,30 @@ Public Class ImageTests
         Return folder
     End Function
 
+    ''' <summary>
+    ''' Opens the File view on selectedFile, clicks the target button that pick names and waits up
+    ''' to 30 seconds for the image conversion to end; returns the texts of the dialogs shown.
+    ''' </summary>
+    Private Shared Function ConvertInFileView(ByVal pick As Func(Of FileConverter, Button)) As List(Of String)
+        Using view As New FileConverter
+            Return AnswerDialogs(DialogResult.OK, Sub()
+                                                      view.Show()
+                                                      pick(view).PerformClick()
+                                                      Dim deadline As Date = Date.Now.AddSeconds(30)
+                                                      Do While (view.BackgroundWorkerImage.IsBusy OrElse view.progressbarConversionStatus.Visible) AndAlso Date.Now < deadline
+                                                          Application.DoEvents()
+                                                      Loop
+                                                  End Sub)
+        End Using
+    End Function
+
     <Fact>
     Public Sub FileViewConvertsPngToBmpKeepingEveryPixel()
         Dim folder As String = NewFolder()
         Dim picture As Bitmap = MakePng(Path.Combine(folder, "picture.png"))
         StartModule.selectedFile = Path.Combine(folder, "picture.png")
         Try
-            Using view As New FileConverter
-                Dim said = AnswerDialogs(DialogResult.OK, Sub()
-                                                              view.Show()
-                                                              view.btnBmp.PerformClick()
-                                                              Dim deadline As Date = Date.Now.AddSeconds(30)
-                                                              Do While (view.BackgroundWorkerImage.IsBusy OrElse view.progressbarConversionStatus.Visible) AndAlso Date.Now < deadline
-                                                                  Application.DoEvents()
-                                                              Loop
-                                                          End Sub)
-                Assert.Empty(said)
-            End Using
+            Assert.Empty(ConvertInFileView(Function(view) view.btnBmp))
         Finally
             StartModule.selectedFile = ""
         End Try
@@ -68,16 +75,7 @@ Public Class ImageTests
         StartModule.selectedFile = Path.Combine(folder, "picture.png")
         BullsHitConverter.My.Settings.afterConversion = 1
         Try
-            Using view As New FileConverter
-                Dim said = AnswerDialogs(DialogResult.OK, Sub()
-                                                              view.Show()
-                                                              view.btnExr.PerformClick()
-                                                              Do While view.BackgroundWorkerImage.IsBusy OrElse view.progressbarConversionStatus.Visible
-                                                                  Application.DoEvents()
-                                                              Loop
-                                                          End Sub)
-                Assert.StartsWith(BullsHitConverter.My.Resources.Couldnotconvert, said.Single())
-            End Using
+            Assert.StartsWith(BullsHitConverter.My.Resources.Couldnotconvert, ConvertInFileView(Function(view) view.btnExr).Single())
         Finally
             StartModule.selectedFile = ""
             BullsHitConverter.My.Settings.afterConversion = 0
