@@ -94,7 +94,7 @@ Partial Public Class FileConverter
                 flowpanelFileConversions.Enabled = False
                 btnInputBrowse.Enabled = False   'disable input and output browse
                 updateProgressStatus(30, My.Resources.Converting)
-                ConvertDocument(bttn.Text.ToLower)
+                ConvertDocument(toFileType)
                 If Not conversionFailed Then
                     updateProgressStatus(100, My.Resources.ConvertedSuccessfully)
                     processAfterConversion()
